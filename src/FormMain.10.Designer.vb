@@ -1,0 +1,53 @@
+Partial Class FormMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBoxZusatz As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxName As System.Windows.Forms.TextBox
+    Friend WithEvents PanelUnten As System.Windows.Forms.Panel
+    Friend WithEvents ButtonBrief As System.Windows.Forms.Button
+    Friend WithEvents ButtonLaden As System.Windows.Forms.Button
+    Friend WithEvents ButtonVorschau As System.Windows.Forms.Button
+    Friend WithEvents ButtonDrucken As System.Windows.Forms.Button
+    Friend WithEvents ButtonBestellen As System.Windows.Forms.Button
+    Friend WithEvents ButtonSpeichernBrief As System.Windows.Forms.Button
+    Friend WithEvents ButtonDesign As System.Windows.Forms.Button
+    Friend WithEvents AdressenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BearbeitenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AdressenLadenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AdressenSpeichernToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DesignToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DesignLadenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DesignSpeichernToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BestellenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FreischaltenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PanelMusterSchnitt As System.Windows.Forms.Panel
+    Friend WithEvents ButtonDesignStart As System.Windows.Forms.Button
+    Friend WithEvents ButtonMusterLöschen As System.Windows.Forms.Button
+    Friend WithEvents ButtonSchnittVor As System.Windows.Forms.Button
+    Friend WithEvents ButtonSchnittZurück As System.Windows.Forms.Button
+    Friend WithEvents PanelMusterBild As System.Windows.Forms.Panel
+    Friend WithEvents ButtonMusterBildStart As System.Windows.Forms.Button
+    Friend WithEvents ButtonMusterFarbe As System.Windows.Forms.Button
+    Friend WithEvents LinkLabelMusterladen As System.Windows.Forms.LinkLabel
+    Friend WithEvents ButtonMusterZurück As System.Windows.Forms.Button
+    Friend WithEvents ButtonMusterVor As System.Windows.Forms.Button
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents TextBoxAbsLand As System.Windows.Forms.TextBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxKategorie As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxAnrede As System.Windows.Forms.ComboBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxAbsPLZ As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxAbsVorname As System.Windows.Forms.TextBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxAbsOrt As System.Windows.Forms.TextBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxAbsName As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxAbsPostfach As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxAbsFirma As System.Windows.Forms.TextBox
+End Class

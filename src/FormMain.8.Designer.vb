@@ -1,0 +1,49 @@
+Partial Class FormMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NumericUpDownPreis14 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownAnzahl14 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TextBoxArtikel14 As System.Windows.Forms.TextBox
+    Friend WithEvents NumericUpDownPreis13 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownAnzahl13 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TextBoxArtikel13 As System.Windows.Forms.TextBox
+    Friend WithEvents LinkLabelErhöhen As System.Windows.Forms.LinkLabel
+    Friend WithEvents SupportanfrageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NumericUpDownMwSt2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBoxMwSt1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxMwSt24 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxMwSt23 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxMwSt22 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxMwSt21 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxMwSt20 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxMwSt19 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxMwSt18 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxMwSt17 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxMwSt16 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxMwSt15 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxMwSt14 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxMwSt13 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxMwSt12 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxMwSt11 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxMwSt10 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxMwSt9 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxMwSt8 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxMwSt7 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxMwSt6 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxMwSt5 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxMwSt4 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxMwSt3 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxMwSt2 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxStatus As System.Windows.Forms.ComboBox
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ArtikeltexteLöschenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PanelMwSt As System.Windows.Forms.Panel
+    Friend WithEvents PanelDesignRechts As System.Windows.Forms.Panel
+    Friend WithEvents ButtonMusterZurücksetzen As System.Windows.Forms.Button
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripComboBox1 As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripButtonKartengröße As System.Windows.Forms.ToolStripButton
+End Class
