@@ -1892,7 +1892,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
-         Global.System.Configuration.DefaultSettingValueAttribute("0")>
+         Global.System.Configuration.DefaultSettingValueAttribute("1")>
         Public Property MusterFarbverschiebung() As Single
             Get
                 Return CType(Me("MusterFarbverschiebung"), Single)
@@ -1928,7 +1928,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
-         Global.System.Configuration.DefaultSettingValueAttribute("200")>
+         Global.System.Configuration.DefaultSettingValueAttribute("1")>
         Public Property MusterTransparenz() As Single
             Get
                 Return CType(Me("MusterTransparenz"), Single)
@@ -2408,7 +2408,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
-         Global.System.Configuration.DefaultSettingValueAttribute("1")>
+         Global.System.Configuration.DefaultSettingValueAttribute("2")>
         Public Property Textausrichtung() As Integer
             Get
                 Return CType(Me("Textausrichtung"), Integer)
@@ -2588,7 +2588,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
-         Global.System.Configuration.DefaultSettingValueAttribute("Arial, 9pt")>
+         Global.System.Configuration.DefaultSettingValueAttribute("Arial, 8pt")>
         Public Property FontAbsender() As Global.System.Drawing.Font
             Get
                 Return CType(Me("FontAbsender"), Global.System.Drawing.Font)
@@ -2696,7 +2696,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
-         Global.System.Configuration.DefaultSettingValueAttribute("Arial, 20pt, style=Bold")>
+         Global.System.Configuration.DefaultSettingValueAttribute("Arial, 16pt, style=Bold")>
         Public Property FontName() As Global.System.Drawing.Font
             Get
                 Return CType(Me("FontName"), Global.System.Drawing.Font)

@@ -25,6 +25,14 @@ Public Class Oberfläche
             AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() server.Kill()
             Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & Port)
             Threading.Thread.Sleep(1000)
+            ' Jeder Testlauf beginnt mit den Standardeinstellungen und leerem Datenordner.
+            ' Mono speichert user.config unter LocalApplicationData\<Firma>\<Programm>_...
+            Dim lokal As String = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
+            For Each ordner In IO.Directory.GetDirectories(lokal).SelectMany(Function(d) IO.Directory.GetDirectories(d, "DorsaNia.Tests_*"))
+                IO.Directory.Delete(ordner, True)
+            Next
+            Dim daten As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "DorsaNia")
+            If IO.Directory.Exists(daten) Then IO.Directory.Delete(daten, True)
         End If
         bereit.Reset()
         Haupt = Nothing
