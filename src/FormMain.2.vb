@@ -298,17 +298,17 @@ Partial Public Class FormMain
 #End Region
 
 #Region "Einstellungen ändern"
-    Private Sub TextBoxabsFirma_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBoxabsFirma_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxAbsFirma.LostFocus
         ' Contains keeps duplicates out of the autocomplete list. An empty box adds an empty entry
         ' once.
         If Not My.Settings.AutoTextFirma.Contains(TextBoxAbsFirma.Text) Then My.Settings.AutoTextFirma.Add(TextBoxAbsFirma.Text)
     End Sub
 
-    Private Sub TextBoxabsPos_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBoxabsPos_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxAbsPos.LostFocus
         If Not My.Settings.AutoTextPos.Contains(TextBoxAbsPos.Text) Then My.Settings.AutoTextPos.Add(TextBoxAbsPos.Text)
     End Sub
 
-    Private Sub TextBoxabsPostfach_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBoxabsPostfach_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxAbsPostfach.LostFocus
         If Not My.Settings.AutoTextPostfach.Contains(TextBoxAbsPostfach.Text) Then My.Settings.AutoTextPostfach.Add(TextBoxAbsPostfach.Text)
     End Sub
 
@@ -333,7 +333,7 @@ Partial Public Class FormMain
 
     End Sub
 
-    Private Sub TextBoxabsName_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBoxabsName_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxAbsName.LostFocus
         If Not My.Settings.AutoTextName.Contains(TextBoxAbsName.Text) Then My.Settings.AutoTextName.Add(TextBoxAbsName.Text)
     End Sub
 
@@ -352,7 +352,7 @@ Partial Public Class FormMain
 
     End Sub
 
-    Private Sub TextBoxabsStraße_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBoxabsStraße_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxAbsStraße.LostFocus
         If Not My.Settings.AutoTextStraße.Contains(TextBoxAbsStraße.Text) Then My.Settings.AutoTextStraße.Add(TextBoxAbsStraße.Text)
     End Sub
 
@@ -365,7 +365,7 @@ Partial Public Class FormMain
 
     End Sub
 
-    Private Sub TextBoxabsOrt_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBoxabsOrt_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxAbsOrt.LostFocus
         If Not My.Settings.AutoTextOrt.Contains(TextBoxAbsOrt.Text) Then My.Settings.AutoTextOrt.Add(TextBoxAbsOrt.Text)
     End Sub
 
@@ -477,7 +477,7 @@ Partial Public Class FormMain
         prg.createVisitenkarte()
     End Sub
 
-    Private Sub ButtonMusterVor_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ButtonMusterVor_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ButtonMusterVor.MouseDown
         TimerMuster.Start()
     End Sub
 

@@ -228,7 +228,7 @@ Partial Public Class Programm
                 Dim datei As String = PfadMuster & "SF_Muster" & My.Settings.MusterBild.ToString("0000") & ".jpg"
                 If My.Settings.MusterBild > 0 AndAlso File.Exists(datei) Then
                     Using bild As New Bitmap(datei)
-                        zeichneBild(g, bild, fläche)
+                        zeichneMusterbild(g, bild, fläche)
                     End Using
                 End If
             Case 1
@@ -240,16 +240,26 @@ Partial Public Class Programm
                     g.FillPath(br, pfad)
                 End Using
             Case 3
-                If BildMuster IsNot Nothing Then zeichneBild(g, BildMuster, fläche)
+                If BildMuster IsNot Nothing Then zeichneMusterbild(g, BildMuster, fläche)
         End Select
         g.Clip = alt
     End Sub
 
-    Private Sub zeichneBild(ByVal g As Graphics, ByVal bild As Image, ByVal ziel As RectangleF)
+    ''' <summary>
+    ''' Bild in das Zielrechteck (mm); ein Bildpunkt wird über die Transformation skaliert.
+    ''' </summary>
+    Private Sub zeichneBild(ByVal g As Graphics, ByVal bild As Image, ByVal ziel As RectangleF, ByVal attr As ImageAttributes)
+        Dim zustand As GraphicsState = g.Save()
+        g.TranslateTransform(ziel.X, ziel.Y)
+        g.ScaleTransform(ziel.Width / bild.Width, ziel.Height / bild.Height)
+        g.DrawImage(bild, New Rectangle(0, 0, bild.Width, bild.Height), 0, 0, bild.Width, bild.Height, GraphicsUnit.Pixel, attr)
+        g.Restore(zustand)
+    End Sub
+
+    Private Sub zeichneMusterbild(ByVal g As Graphics, ByVal bild As Image, ByVal ziel As RectangleF)
         Using attr As New ImageAttributes
             attr.SetColorMatrix(New ColorMatrix(Farbmatrix()))
-            g.DrawImage(bild, New PointF() {ziel.Location, New PointF(ziel.Right, ziel.Top), New PointF(ziel.Left, ziel.Bottom)},
-                        New RectangleF(0, 0, bild.Width, bild.Height), GraphicsUnit.Pixel, attr)
+            zeichneBild(g, bild, ziel, attr)
         End Using
     End Sub
 
@@ -301,8 +311,7 @@ Partial Public Class Programm
             If s.BildPositionManuell Then bx = s.BildPositionLeft : by = s.BildPositionTop
             Using attr As New ImageAttributes
                 If s.BildTransparent Then attr.SetColorKey(Color.FromArgb(245, 245, 245), Color.White)
-                g.DrawImage(Bild, New PointF() {New PointF(bx, by), New PointF(bx + bw, by), New PointF(bx, by + bh)},
-                            New RectangleF(0, 0, Bild.Width, Bild.Height), GraphicsUnit.Pixel, attr)
+                zeichneBild(g, Bild, New RectangleF(bx, by, bw, bh), attr)
             End Using
         End If
 

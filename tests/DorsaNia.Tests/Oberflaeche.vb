@@ -6,6 +6,15 @@ Imports System.Threading
 ''' </summary>
 <CollectionDefinition("Programm")>
 Public Class Oberfläche
+    Implements ICollectionFixture(Of Oberfläche.Sitzung)
+
+    ''' <summary>Beendet nach allen Tests den Herstellerserver.</summary>
+    Public Class Sitzung
+        Implements IDisposable
+        Public Sub Dispose() Implements IDisposable.Dispose
+            If server IsNot Nothing AndAlso Not server.HasExited Then server.Kill()
+        End Sub
+    End Class
 
     Private Shared thread As Thread
     Private Shared server As Process
@@ -21,8 +30,7 @@ Public Class Oberfläche
         If server Is Nothing Then
             ' Herstellerserver (stubs/) als Proxy, meldet Version 2.0
             Dim exe As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "stubs", "Herstellerserver", "bin", "Debug", "net48", "Herstellerserver.exe"))
-            server = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & Port & " 2.0 20") With {.UseShellExecute = False})
-            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() server.Kill()
+            server = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & Port & " 2.0 20") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
             Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & Port)
             Threading.Thread.Sleep(1000)
             ' Jeder Testlauf beginnt mit den Standardeinstellungen und leerem Datenordner.
@@ -69,13 +77,60 @@ Public Class Oberfläche
         If Haupt IsNot Nothing AndAlso Haupt.Visible AndAlso Application.OpenForms.Count = 1 Then bereit.Set()
     End Sub
 
-    Public Shared Function Knöpfe(ByVal c As Control) As IEnumerable(Of Button)
-        Dim liste As New List(Of Button)
+    Public Shared Function Steuerelemente(ByVal c As Control) As IEnumerable(Of Control)
+        Dim liste As New List(Of Control)
         For Each k As Control In c.Controls
-            If TypeOf k Is Button Then liste.Add(DirectCast(k, Button))
-            liste.AddRange(Knöpfe(k))
+            liste.Add(k)
+            liste.AddRange(Steuerelemente(k))
         Next
         Return liste
+    End Function
+
+    Public Shared Function Knöpfe(ByVal c As Control) As IEnumerable(Of Button)
+        Return Steuerelemente(c).OfType(Of Button)()
+    End Function
+
+    ''' <summary>
+    ''' Beantwortet Monos Datei-Dialog (Öffnen/Speichern) mit dem Pfad.
+    ''' </summary>
+    Public Shared Function DateiDialog(ByVal f As Form, ByVal pfad As String) As Boolean
+        Dim knopf = Knöpfe(f).FirstOrDefault(Function(b) b.Text = "Save" Or b.Text = "Open")
+        Dim label = Steuerelemente(f).FirstOrDefault(Function(c) c.Text = "File name:")
+        If knopf Is Nothing Or label Is Nothing Then Return False
+        Steuerelemente(f).OfType(Of ComboBox)().First(Function(c) c.Top = label.Top).Text = pfad
+        knopf.PerformClick()
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Ein Zug am Schieberegler wie vom Benutzer (Value und Scroll).
+    ''' </summary>
+    Public Shared Sub Schieben(ByVal t As TrackBar, ByVal wert As Integer)
+        t.Value = wert
+        GetType(TrackBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(t, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Anteil der Bildpunkte, in denen sich zwei gleich große Bilder unterscheiden.
+    ''' </summary>
+    Public Shared Function Unterschied(ByVal a As Bitmap, ByVal b As Bitmap) As Double
+        If a.Size <> b.Size Then Return 1
+        Dim anders As Integer, alle As Integer
+        For x As Integer = 0 To a.Width - 1 Step 2
+            For y As Integer = 0 To a.Height - 1 Step 2
+                alle += 1
+                If a.GetPixel(x, y) <> b.GetPixel(x, y) Then anders += 1
+            Next
+        Next
+        Return anders / alle
+    End Function
+
+    Public Shared Function Temp(ByVal name As String) As String
+        Dim ordner As String = IO.Path.Combine(IO.Path.GetTempPath(), "DorsaNiaTests")
+        IO.Directory.CreateDirectory(ordner)
+        Dim pfad As String = IO.Path.Combine(ordner, name)
+        If IO.File.Exists(pfad) Then IO.File.Delete(pfad)
+        Return pfad
     End Function
 
     Public Shared Sub Ausführen(ByVal a As Action)
@@ -87,7 +142,7 @@ Public Class Oberfläche
                              fehler = ex
                          End Try
                      End Sub)
-        If fehler IsNot Nothing Then Throw New Exception(fehler.Message, fehler)
+        If fehler IsNot Nothing Then Throw New Exception(fehler.ToString, fehler)
     End Sub
 
     Public Shared Function Ausführen(Of T)(ByVal f As Func(Of T)) As T
