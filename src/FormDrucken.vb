@@ -29,6 +29,8 @@ Public Class FormDrucken
         setParameter()
         If PrintDialog1.ShowDialog = DialogResult.OK Then
             Try
+                ' Die Vorschau lässt unter Mono ihren PreviewPrintController am Dokument zurück
+                PrintDocument1.PrintController = New PrintControllerWithStatusDialog(New StandardPrintController)
                 PrintDocument1.Print()
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
@@ -99,10 +101,23 @@ Public Class FormDrucken
     ''' auf der letzten Seite die Summen und die Bemerkung.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(sender As Object, e As PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim g As Graphics = e.Graphics
         Dim s = My.Settings
-        g.PageUnit = GraphicsUnit.Millimeter
-        If Not prg.vorschau Then g.TranslateTransform(s.DruckAusgleichX, s.DruckAusgleichY)
+        ' Die Seite entsteht wie die Vorschau als Bild in mm (Monos Druckgrafik zeichnet keinen Text mit
+        ' Transformation) und wird in 1/100 Zoll auf die Druckseite gesetzt.
+        Const dpi As Single = 200
+        Using seite As New Bitmap(CInt(s.Breite / 25.4F * dpi), CInt(s.Höhe / 25.4F * dpi)), g As Graphics = Graphics.FromImage(seite)
+            g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
+            g.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
+            g.ScaleTransform(dpi / 25.4F, dpi / 25.4F)
+            zeichneRechnung(g, e)
+            Dim dx As Single = If(prg.vorschau, 0, s.DruckAusgleichX), dy As Single = If(prg.vorschau, 0, s.DruckAusgleichY)
+            e.Graphics.PageUnit = GraphicsUnit.Display
+            e.Graphics.DrawImage(seite, dx / 25.4F * 100, dy / 25.4F * 100, s.Breite / 25.4F * 100, s.Höhe / 25.4F * 100)
+        End Using
+    End Sub
+
+    Private Sub zeichneRechnung(ByVal g As Graphics, ByVal e As PrintPageEventArgs)
+        Dim s = My.Settings
         prg.zeichneSeite(g)
 
         Dim x1 As Single = s.SeiteRandLinks + s.SeiteRandText
@@ -133,17 +148,11 @@ Public Class FormDrucken
 
         ' Spalten: Pos, Text, Menge, Einheit, Einzelpreis, MwSt, Gesamt
         Dim sp() As Single = {x1, x1 + 10, x2 - 90, x2 - 72, x2 - 55, x2 - 35, x2 - 22, x2}
-        Dim unten As Single
-        Using fk As Font = prg.mmSchrift(s.FontKonto)
-            unten = s.Höhe - s.SeiteRandUnten - s.SeiteRandText - 4 * fk.GetHeight(g) - 10
-        End Using
+        Dim unten As Single = s.Höhe - s.SeiteRandUnten - s.SeiteRandText - 4 * prg.Zeilenhöhe(s.FontKonto) - 10
         Zeilenkopf(g, sp, y)
 
         Rechnen()
-        Dim zeile As Single
-        Using fa As Font = prg.mmSchrift(s.FontArtikel)
-            zeile = fa.GetHeight(g)
-        End Using
+        Dim zeile As Single = prg.Zeilenhöhe(s.FontArtikel)
         Dim nr As Integer = prg.Artikelstart + 1
         Do While nr <= 24
             If CStr(Wert("Art", nr)) <> "" Then
@@ -166,12 +175,12 @@ Public Class FormDrucken
                 g.DrawLine(stift, sp(4), y + 1, x2, y + 1)
             End Using
             y += 2
-            Dim brutto As String = If(s.Nettopreis, "Gesamtbetrag", "Gesamtbetrag (inkl. MwSt)")
+            Dim gesamt As String = If(s.Nettopreis, "Gesamtbetrag", "Gesamtbetrag (inkl. MwSt)")
             Summe(g, sp, "Nettobetrag", Netto, y)
             For Each paar In MwStJeSatz
                 Summe(g, sp, "MwSt " & paar.Key.ToString("0.#") & " %", paar.Value, y)
             Next
-            Summe(g, sp, brutto, Brutto, y)
+            Summe(g, sp, gesamt, Brutto, y)
             y += zeile
             prg.Zeile(g, s.Bemerkung, s.FontArtikel, s.FontFarbeArtikel, 1, x1, x2, y)
             e.HasMorePages = False

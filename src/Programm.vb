@@ -274,11 +274,18 @@ Partial Public Class Programm
                 Case 3 : sf.Alignment = StringAlignment.Center
                 Case Else : sf.Alignment = StringAlignment.Near
             End Select
-            Dim hoehe As Single = schrift.GetHeight(g)
+            Dim hoehe As Single = Zeilenhöhe(f)
             g.DrawString(text, schrift, br, New RectangleF(x1, y, x2 - x1, hoehe * 1.2F), sf)
             y += hoehe
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Zeilenabstand einer Schrift in mm, unabhängig von der Einheit der Grafik.
+    ''' </summary>
+    Public Function Zeilenhöhe(ByVal f As Font) As Single
+        Return f.SizeInPoints * 25.4F / 72 * f.FontFamily.GetLineSpacing(f.Style) / f.FontFamily.GetEmHeight(f.Style)
+    End Function
 
     Private Function Verbinden(ByVal trenner As String, ParamArray teile() As String) As String
         Return String.Join(trenner, Array.FindAll(teile, Function(t) t IsNot Nothing AndAlso t.Trim <> ""))
@@ -337,13 +344,11 @@ Partial Public Class Programm
             zeilen.Add(Verbinden("   ", If(s.Iban <> "", "IBAN " & s.Iban, ""), If(s.Swift <> "", "BIC " & s.Swift, "")))
             zeilen.Add(Verbinden("   ", If(s.Steuernummer <> "", "Steuernr. " & s.Steuernummer, ""), If(s.UId <> "", "USt-IdNr. " & s.UId, ""), s.Sonstiges1))
             zeilen.RemoveAll(Function(t) t = "")
-            Using f As Font = mmSchrift(s.FontKonto)
-                Dim yu As Single = h - s.SeiteRandUnten - s.SeiteRandText - zeilen.Count * f.GetHeight(g)
-                If s.LinieUnten Then g.DrawLine(stift, x1, yu - 1, x2, yu - 1)
-                For Each t In zeilen
-                    Zeile(g, t, s.FontKonto, s.FontFarbeKonto, s.TextausrichtungUnten, x1, x2, yu)
-                Next
-            End Using
+            Dim yu As Single = h - s.SeiteRandUnten - s.SeiteRandText - zeilen.Count * Zeilenhöhe(s.FontKonto)
+            If s.LinieUnten Then g.DrawLine(stift, x1, yu - 1, x2, yu - 1)
+            For Each t In zeilen
+                Zeile(g, t, s.FontKonto, s.FontFarbeKonto, s.TextausrichtungUnten, x1, x2, yu)
+            Next
         End Using
 
         ' Faltmarken und Lochmarke

@@ -19,6 +19,7 @@ Public Class Oberfläche
     Private Shared thread As Thread
     Private Shared server As Process
     Private Shared bereit As New ManualResetEvent(False)
+    Private Shared ruhig As Integer
     Public Shared Haupt As FormMain
     ''' <summary>Antwort auf einen offenen Dialog; True, wenn erledigt.</summary>
     Public Shared Antwort As Func(Of Form, Boolean)
@@ -68,13 +69,15 @@ Public Class Oberfläche
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If TypeOf f Is FormMain Then
                 Haupt = DirectCast(f, FormMain)
-            ElseIf f.Visible Then
+            ElseIf f.Visible And f.Name <> "PrintingDialog" Then
                 If Antwort IsNot Nothing AndAlso Antwort(f) Then Continue For
                 Dim knopf = Knöpfe(f).FirstOrDefault(Function(b) {"No", "Nein", "Schließen", "Abbrechen", "Cancel", "OK", "Ok", "Close"}.Contains(b.Text.Replace("&", "")))
                 If knopf IsNot Nothing Then knopf.PerformClick() Else f.Close()
             End If
         Next
-        If Haupt IsNot Nothing AndAlso Haupt.Visible AndAlso Application.OpenForms.Count = 1 Then bereit.Set()
+        ' Bereit, wenn das Hauptfenster drei Ticks lang allein offen ist (Load zeigt nacheinander mehrere Dialoge)
+        ruhig = If(Haupt IsNot Nothing AndAlso Haupt.Visible AndAlso Haupt.Enabled AndAlso Application.OpenForms.Cast(Of Form).Count(Function(x) x.Visible) = 1, ruhig + 1, 0)
+        If ruhig >= 3 Then bereit.Set()
     End Sub
 
     Public Shared Function Steuerelemente(ByVal c As Control) As IEnumerable(Of Control)
