@@ -69,9 +69,10 @@ Partial Class FormAdressen
         'DataGridView1
         '
         Me.DataGridView1.AutoGenerateColumns = False
-        Me.DataGridView1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn2, Me.Anrede, Me.Firma, Me.Vorname, Me.Nachname, Me.Position, Me.Postfach, Me.Straße, Me.Land, Me.Postleitzahl, Me.Ort, Me.LieferAnrede, Me.LieferFirma, Me.LieferVorname, Me.LieferNachname, Me.LieferPosition, Me.LieferPostfach, Me.LieferStraße, Me.LieferLand, Me.LieferPostleitzahl, Me.LieferOrt, Me.Kategorie})
+        ' Erst nach den Spalten: Mono misst sonst Zellen der neuen Zeile, die es noch nicht gibt
+        Me.DataGridView1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.DataGridView1.DataSource = Me.AdressenBindingSource
         Me.DataGridView1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView1.Location = New System.Drawing.Point(0, 22)

@@ -378,7 +378,8 @@ Partial Public Class FormMain
 
     Private Sub ButtonAdresseLöschen_Click(sender As Object, e As System.EventArgs) Handles ButtonAdresseLöschen.Click
         If Me.DataGridView1.SelectedRows.Count > 0 Then
-            Me.DataGridView1.Rows.Remove(Me.DataGridView1.SelectedRows(0))
+            ' Über die gebundene Zeile löschen: Monos DataGridView entfernt sonst nur die Anzeige
+            CType(Me.DataGridView1.SelectedRows(0).DataBoundItem, DataRowView).Delete()
         End If
     End Sub
 

@@ -128,6 +128,13 @@ Public Class Oberfläche
         Return anders / alle
     End Function
 
+    ''' <summary>
+    ''' Ein Klick auf einen LinkLabel wie vom Benutzer.
+    ''' </summary>
+    Public Shared Sub Klick(ByVal l As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(l, {New LinkLabelLinkClickedEventArgs(l.Links(0))})
+    End Sub
+
     Public Shared Function Temp(ByVal name As String) As String
         Dim ordner As String = IO.Path.Combine(IO.Path.GetTempPath(), "DorsaNiaTests")
         IO.Directory.CreateDirectory(ordner)

@@ -14,12 +14,8 @@ Public Class RechnungTests
         h = Oberfläche.Haupt
         Oberfläche.Ausführen(Sub()
                                  h.TabControl1.SelectTab(0)
-                                 Klick(h.LinkLabelArtikelLöschen)
+                                 Oberfläche.Klick(h.LinkLabelArtikelLöschen)
                              End Sub)
-    End Sub
-
-    Private Shared Sub Klick(ByVal l As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(l, {New LinkLabelLinkClickedEventArgs(l.Links(0))})
     End Sub
 
     ''' <summary>Zeile nr wie vom Benutzer: Text, Menge, Preis, MwSt-Auswahl.</summary>
@@ -36,18 +32,18 @@ Public Class RechnungTests
                                  h.TextBoxRechnungsnummer.Text = "RE-0099"
                                  h.TextBoxAbsFirma.Text = "Kunde AG"
                                  h.TextBoxDatumRechnung.Text = "1.1.2000"
-                                 Klick(h.LinkLabelNeueRechnung)
+                                 Oberfläche.Klick(h.LinkLabelNeueRechnung)
                                  Assert.Equal("RE-0100", S.Default.ReNummer)
                                  Assert.Equal("", S.Default.AdrFirma)
                                  Assert.Equal(Today.ToShortDateString, h.TextBoxDatumRechnung.Text)
-                                 Klick(h.LinkLabelErhöhen)
+                                 Oberfläche.Klick(h.LinkLabelErhöhen)
                                  Assert.Equal("RE-0101", h.TextBoxRechnungsnummer.Text)
                                  h.TextBoxDatumLieferung.Text = ""
                                  GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(h.TextBoxDatumLieferung, {EventArgs.Empty})
                                  Assert.Equal(Today.ToShortDateString, S.Default.ReLieferdatum)
                                  Position(1, "Beratung", 3, 50, 1)
                                  Assert.Equal(1, S.Default.Mw1)
-                                 Klick(h.LinkLabelArtikelLöschen)
+                                 Oberfläche.Klick(h.LinkLabelArtikelLöschen)
                                  Assert.Equal("", S.Default.Art1)
                                  Assert.Equal(1D, S.Default.ArtAnzahl1)
                                  Assert.Equal(0D, S.Default.ArtPreis1)
@@ -73,8 +69,8 @@ Public Class RechnungTests
         Oberfläche.Ausführen(Sub() h.ButtonSpeichernBrief.PerformClick())
         Assert.True(IO.File.Exists(datei))
         Oberfläche.Ausführen(Sub()
-                                 Klick(h.LinkLabelNeueRechnung)
-                                 Klick(h.LinkLabelArtikelLöschen)
+                                 Oberfläche.Klick(h.LinkLabelNeueRechnung)
+                                 Oberfläche.Klick(h.LinkLabelArtikelLöschen)
                                  h.TextBoxBemerkung.Text = ""
                                  prg.Bild = Nothing
                              End Sub)

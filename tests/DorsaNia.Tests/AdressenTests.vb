@@ -1,0 +1,162 @@
+Imports S = DorsaNia.My.MySettings
+
+''' <summary>
+''' Jobs 13 bis 15: Adressbuch, Artikelliste, gespeicherte Artikeltexte.
+''' </summary>
+<Collection("Programm")>
+Public Class AdressenTests
+
+    Private ReadOnly h As FormMain
+
+    Public Sub New()
+        Oberfläche.Starten()
+        h = Oberfläche.Haupt
+        Oberfläche.Ausführen(Sub()
+                                 h.TabControl1.SelectTab(0)
+                                 h.DataSetAdressen.Tables("Adressen").Clear()
+                                 h.DataSetArtikel.Tables("Artikel").Clear()
+                                 Application.DoEvents()
+                             End Sub)
+    End Sub
+
+    Private Sub Empfänger(ByVal firma As String, ByVal name As String)
+        h.ComboBoxAnrede.Text = "Frau"
+        h.TextBoxAbsFirma.Text = firma
+        h.TextBoxAbsVorname.Text = "Eva"
+        h.TextBoxAbsName.Text = name
+        h.TextBoxAbsPos.Text = "Einkauf"
+        h.TextBoxAbsPostfach.Text = ""
+        h.TextBoxAbsStraße.Text = "Weg 2"
+        h.TextBoxAbsLand.Text = "D"
+        h.TextBoxAbsPLZ.Text = "54321"
+        h.TextBoxAbsOrt.Text = "Köln"
+        h.ComboBoxKategorie.Text = "Kunde"
+        h.TextBoxKundennummer.Text = "K-9"
+    End Sub
+
+    <Fact>
+    Public Sub Adresse_hinzufügen_und_verwenden_füllt_den_Empfänger()
+        Oberfläche.Ausführen(Sub()
+                                 Empfänger("Nord AG", "Meier")
+                                 h.ButtonAdresseHinzufügen.PerformClick()
+                                 Empfänger("Süd GmbH", "Huber")
+                                 h.ButtonAdresseHinzufügen.PerformClick()
+                                 Dim tabelle = h.DataSetAdressen.Tables("Adressen")
+                                 Assert.Equal(2, tabelle.Rows.Count)
+                                 Assert.Equal("Nord AG - Meier Eva", tabelle.Rows(0)("Listenanzeige"))
+                                 Oberfläche.Klick(h.LinkLabelAdrLöschen)
+                                 Assert.Equal("", S.Default.AdrFirma)
+                                 h.DataGridView1.ClearSelection()
+                                 h.DataGridView1.Rows(0).Selected = True
+                                 h.ButtonAdresseVerwenden.PerformClick()
+                                 Assert.Equal("Nord AG", S.Default.AdrFirma)
+                                 Assert.Equal("Meier", S.Default.AdrName)
+                                 Assert.Equal("Eva", S.Default.AdrVorname)
+                                 Assert.Equal("54321", S.Default.AdrPLZ)
+                                 Assert.Equal("Frau", h.ComboBoxAnrede.Text)
+                                 Assert.Equal("K-9", h.TextBoxKundennummer.Text)
+                                 Assert.Equal(CInt(tabelle.Rows(0)("Id")), prg.SelectedAdresse)
+                                 h.DataGridView1.ClearSelection()
+                                 h.DataGridView1.Rows(1).Selected = True
+                                 h.ButtonAdresseLöschen.PerformClick()
+                                 Assert.Equal(1, tabelle.Rows.Count)
+                             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Adresse_in_FormAdressen_wählen_füllt_den_Empfänger()
+        Oberfläche.Ausführen(Sub()
+                                 Empfänger("West KG", "Schulz")
+                                 h.ButtonAdresseHinzufügen.PerformClick()
+                                 Oberfläche.Klick(h.LinkLabelAdrLöschen)
+                             End Sub)
+        Oberfläche.Antwort = Function(f)
+                                 If TypeOf f IsNot FormAdressen Then Return False
+                                 Dim fa = DirectCast(f, FormAdressen)
+                                 GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fa.DataGridView1, {New DataGridViewCellEventArgs(2, 0)})
+                                 Return True
+                             End Function
+        Oberfläche.Ausführen(Sub() h.BearbeitenToolStripMenuItem.PerformClick())
+        Oberfläche.Antwort = Nothing
+        Assert.Equal("West KG", S.Default.AdrFirma)
+        Assert.Equal("Schulz", S.Default.AdrName)
+        Assert.Equal("Köln", S.Default.AdrOrt)
+        Assert.Equal("Kunde", Oberfläche.Ausführen(Function() h.ComboBoxKategorie.Text))
+    End Sub
+
+    <Fact>
+    Public Sub Artikel_aus_der_Liste_füllen_die_nächste_freie_Zeile()
+        Oberfläche.Ausführen(Sub()
+                                 Oberfläche.Klick(h.LinkLabelArtikelLöschen)
+                                 Dim t = h.DataSetArtikel.Tables("Artikel")
+                                 t.Rows.Add("A1", "Beratung", 2D, "Std.", 80D, 2)
+                                 h.DataGridViewArtikel.ClearSelection()
+                                 h.DataGridViewArtikel.Rows(0).Selected = True
+                                 h.Button1.PerformClick()
+                                 GetType(Control).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(h.DataGridViewArtikel, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
+                                 Assert.Equal("Beratung", S.Default.Art1)
+                                 Assert.Equal(2D, S.Default.ArtAnzahl1)
+                                 Assert.Equal(80D, S.Default.ArtPreis1)
+                                 Assert.Equal("Std.", h.ComboBoxEinheit1.Text)
+                                 Assert.Equal(1, h.ComboBoxMwSt1.SelectedIndex)
+                                 Assert.Equal("Beratung", S.Default.Art2)
+                                 Assert.Equal(80D, S.Default.ArtPreis2)
+                                 Assert.Equal("", S.Default.Art3)
+                             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Artikelliste_wird_in_FormArtikel_bearbeitet_und_als_Datei_gespeichert_und_geladen()
+        Dim datei = Oberfläche.Temp("liste.sfart")
+        Oberfläche.Antwort = Function(f)
+                                 If TypeOf f IsNot FormArtikel Then Return False
+                                 Dim fa = DirectCast(f, FormArtikel)
+                                 Assert.Same(h.DataSetArtikel.Tables("Artikel"), DirectCast(fa.DataGridView1.DataSource, DataSet).Tables(fa.DataGridView1.DataMember))
+                                 h.DataSetArtikel.Tables("Artikel").Rows.Add("B1", "Wartung", 1D, "Std.", 60D, 1)
+                                 fa.ButtonOk.PerformClick()
+                                 Return True
+                             End Function
+        Oberfläche.Ausführen(Sub() h.ArtikelBearbeitenToolStripMenuItem.PerformClick())
+        Oberfläche.Antwort = Function(f) Oberfläche.DateiDialog(f, datei)
+        Oberfläche.Ausführen(Sub() h.ArtikelSpeichernToolStripMenuItem.PerformClick())
+        Assert.True(IO.File.Exists(datei))
+        Oberfläche.Ausführen(Sub() h.DataSetArtikel.Tables("Artikel").Rows.Clear())
+        Oberfläche.Ausführen(Sub() h.ArtikelLadenToolStripMenuItem.PerformClick())
+        Oberfläche.Antwort = Nothing
+        Assert.Equal(datei, S.Default.DateiArtikel)
+        Dim zeile = h.DataSetArtikel.Tables("Artikel").Rows(0)
+        Assert.Equal("Wartung", zeile("Name"))
+        Assert.Equal(60D, zeile("Preis"))
+    End Sub
+
+    <Fact>
+    Public Sub Adressen_werden_als_Datei_gespeichert_und_geladen()
+        Dim datei = Oberfläche.Temp("buch.sfadr")
+        Oberfläche.Ausführen(Sub()
+                                 Empfänger("Ost OHG", "Wolf")
+                                 h.ButtonAdresseHinzufügen.PerformClick()
+                             End Sub)
+        Oberfläche.Antwort = Function(f) Oberfläche.DateiDialog(f, datei)
+        Oberfläche.Ausführen(Sub() h.AdressenSpeichernToolStripMenuItem.PerformClick())
+        Oberfläche.Ausführen(Sub() h.DataSetAdressen.Tables("Adressen").Rows.Clear())
+        Oberfläche.Ausführen(Sub() h.AdressenLadenToolStripMenuItem.PerformClick())
+        Oberfläche.Antwort = Nothing
+        Assert.Equal(datei, S.Default.DateiAdressen)
+        Assert.Equal("Ost OHG", h.DataSetAdressen.Tables("Adressen").Rows(0)("Firma"))
+    End Sub
+
+    <Fact>
+    Public Sub Artikeltexte_löschen_leert_AutoText()
+        Oberfläche.Ausführen(Sub() S.Default.AutoText.Add("Beratung vor Ort"))
+        Oberfläche.Antwort = Function(f)
+                                 Dim ja = Oberfläche.Knöpfe(f).FirstOrDefault(Function(b) b.Text = "Yes")
+                                 If ja Is Nothing Then Return False
+                                 ja.PerformClick()
+                                 Return True
+                             End Function
+        Oberfläche.Ausführen(Sub() h.ArtikeltexteLöschenToolStripMenuItem.PerformClick())
+        Oberfläche.Antwort = Nothing
+        Assert.Equal(0, S.Default.AutoText.Count)
+    End Sub
+
+End Class
