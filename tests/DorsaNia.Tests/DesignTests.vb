@@ -265,6 +265,7 @@ Public Class DesignTests
         Assert.Null(prg.BildHintergrund)
         Oberfläche.Ausführen(Sub()
                                  S.Default.Reset()
+                                 init()
                                  prg.Bild = Nothing : prg.BildMuster = Nothing
                                  prg.createBitmaps() : prg.createVisitenkarte()
                              End Sub)

@@ -145,6 +145,11 @@ Public Class Oberfläche
 
     Public Shared Sub Ausführen(ByVal a As Action)
         Dim fehler As Exception = Nothing
+        ' Erst wenn kein Dialog mehr offen ist (der Timer schließt übrig gebliebene)
+        Dim ende = Date.Now.AddSeconds(10)
+        Do While Not CBool(Haupt.Invoke(Function() Haupt.Enabled)) AndAlso Date.Now < ende
+            Thread.Sleep(100)
+        Loop
         Haupt.Invoke(Sub()
                          Try
                              a()
