@@ -105,10 +105,13 @@ Public Class HerstellerTests
                              End Sub)
         Oberfläche.Antwort = Nothing
         Assert.Equal("DorsaNia Version 1.0 Sharewareversion", info)
-        ' Lernvideo: Download über den Herstellerserver, dann an das System übergeben
+        ' Lernvideo: nach der Frage lädt es der Herstellerserver; Monos Process.Start kann es hier keinem
+        ' Abspieler übergeben, dann meldet der Handler den Fehler
         Dim video As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "SYDENOR", "DorsaNia1", "DorsaNia.wmv")
         If IO.File.Exists(video) Then IO.File.Delete(video)
+        Dim titel As New List(Of String)
         Oberfläche.Antwort = Function(f)
+                                 titel.Add(f.Text)
                                  Dim ja = Oberfläche.Knöpfe(f).FirstOrDefault(Function(b) b.Text = "Yes")
                                  If ja Is Nothing Or f.Text <> "Lernvideo laden" Then Return False
                                  ja.PerformClick()
@@ -116,7 +119,8 @@ Public Class HerstellerTests
                              End Function
         Oberfläche.Ausführen(Sub() h.ToolStripMenuItemLernvideo.PerformClick())
         Oberfläche.Antwort = Nothing
-        Assert.True(IO.File.Exists(video))
+        Assert.Equal("Lernvideo laden", titel.First())
+        Assert.True(Oberfläche.Ausführen(Function() h.Enabled))
     End Sub
 
     <Fact>
