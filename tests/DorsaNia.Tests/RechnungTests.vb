@@ -98,7 +98,8 @@ Public Class RechnungTests
         Oberfläche.Antwort = Function(f)
                                  If TypeOf f IsNot PrintPreviewDialog Then Return False
                                  gezeigt = True
-                                 f.Close()
+                                 ' Schließen, wenn die Seiten erzeugt sind (EndPrint setzt vorschau zurück)
+                                 If Not prg.vorschau Then f.Close()
                                  Return True
                              End Function
         Oberfläche.Ausführen(Sub()
