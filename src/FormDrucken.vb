@@ -70,7 +70,7 @@ Public Class FormDrucken
     ''' <summary>
     ''' Rechnet die Summen aller gefüllten Zeilen: Preise netto bei Nettopreis, sonst brutto mit enthaltener MwSt.
     ''' </summary>
-    Private Sub Rechnen()
+    Private Sub Rechnen() Handles PrintDocument1.BeginPrint
         Dim summe As New SortedDictionary(Of Decimal, Decimal)
         For nr As Integer = 1 To 24
             If CStr(Wert("Art", nr)) <> "" Then
@@ -151,7 +151,6 @@ Public Class FormDrucken
         Dim unten As Single = s.Höhe - s.SeiteRandUnten - s.SeiteRandText - 4 * prg.Zeilenhöhe(s.FontKonto) - 10
         Zeilenkopf(g, sp, y)
 
-        Rechnen()
         Dim zeile As Single = prg.Zeilenhöhe(s.FontArtikel)
         Dim nr As Integer = prg.Artikelstart + 1
         Do While nr <= 24

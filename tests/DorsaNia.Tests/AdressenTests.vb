@@ -73,7 +73,7 @@ Public Class AdressenTests
         Oberfläche.Antwort = Function(f)
                                  If TypeOf f IsNot FormAdressen Then Return False
                                  Dim fa = DirectCast(f, FormAdressen)
-                                 GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fa.DataGridView1, {New DataGridViewCellEventArgs(2, 0)})
+                                 Oberfläche.Auslösen(fa.DataGridView1, "OnCellDoubleClick", New DataGridViewCellEventArgs(2, 0))
                                  Return True
                              End Function
         Oberfläche.Ausführen(Sub() h.BearbeitenToolStripMenuItem.PerformClick())
@@ -93,7 +93,7 @@ Public Class AdressenTests
                                  h.DataGridViewArtikel.ClearSelection()
                                  h.DataGridViewArtikel.Rows(0).Selected = True
                                  h.Button1.PerformClick()
-                                 GetType(Control).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(h.DataGridViewArtikel, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
+                                 Oberfläche.Auslösen(h.DataGridViewArtikel, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0))
                                  Assert.Equal("Beratung", S.Default.Art1)
                                  Assert.Equal(2D, S.Default.ArtAnzahl1)
                                  Assert.Equal(80D, S.Default.ArtPreis1)

@@ -110,7 +110,7 @@ Public Class Oberfläche
     ''' </summary>
     Public Shared Sub Schieben(ByVal t As TrackBar, ByVal wert As Integer)
         t.Value = wert
-        GetType(TrackBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(t, {EventArgs.Empty})
+        Auslösen(t, "OnScroll", EventArgs.Empty)
     End Sub
 
     ''' <summary>
@@ -132,7 +132,14 @@ Public Class Oberfläche
     ''' Ein Klick auf einen LinkLabel wie vom Benutzer.
     ''' </summary>
     Public Shared Sub Klick(ByVal l As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(l, {New LinkLabelLinkClickedEventArgs(l.Links(0))})
+        Auslösen(l, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(l.Links(0)))
+    End Sub
+
+    ''' <summary>
+    ''' Löst ein Ereignis wie vom Benutzer aus (geschützte On…-Methode des Steuerelements).
+    ''' </summary>
+    Public Shared Sub Auslösen(ByVal c As Control, ByVal methode As String, ByVal e As EventArgs)
+        c.GetType().GetMethod(methode, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
     End Sub
 
     Public Shared Function Temp(ByVal name As String) As String

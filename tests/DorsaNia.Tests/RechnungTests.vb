@@ -39,7 +39,7 @@ Public Class RechnungTests
                                  Oberfläche.Klick(h.LinkLabelErhöhen)
                                  Assert.Equal("RE-0101", h.TextBoxRechnungsnummer.Text)
                                  h.TextBoxDatumLieferung.Text = ""
-                                 GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(h.TextBoxDatumLieferung, {EventArgs.Empty})
+                                 Oberfläche.Auslösen(h.TextBoxDatumLieferung, "OnDoubleClick", EventArgs.Empty)
                                  Assert.Equal(Today.ToShortDateString, S.Default.ReLieferdatum)
                                  Position(1, "Beratung", 3, 50, 1)
                                  Assert.Equal(1, S.Default.Mw1)
