@@ -46,7 +46,6 @@ Public Class FormAdressen
         ' formatting of the value.
         If IsDBNull(e.Value) Then
             e.Value = e.CellStyle.NullValue
-            DataGridView1.SelectedCells(0).Value = e.CellStyle.NullValue
             e.FormattingApplied = True
         End If
 

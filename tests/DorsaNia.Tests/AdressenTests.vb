@@ -84,6 +84,48 @@ Public Class AdressenTests
         Assert.Equal("Kunde", Oberfläche.Ausführen(Function() h.ComboBoxKategorie.Text))
     End Sub
 
+    ''' <summary>Eine Zelle wie vom Benutzer: wählen, bearbeiten, Text eingeben, übernehmen, neu zeichnen.</summary>
+    Private Shared Sub Eintippen(ByVal g As DataGridView, ByVal zeile As Integer, ByVal spalte As Integer, ByVal text As String)
+        g.CurrentCell = g.Rows(zeile).Cells(spalte)
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+        g.EndEdit()
+        g.FindForm().Refresh()
+    End Sub
+
+    <Fact>
+    Public Sub Adressen_werden_in_FormAdressen_im_Raster_geändert_und_ergänzt()
+        Oberfläche.Ausführen(Sub()
+                                 Empfänger("Muster GmbH", "Wolf")
+                                 h.TextBoxKundennummer.Text = ""
+                                 h.ButtonAdresseHinzufügen.PerformClick()
+                             End Sub)
+        Dim fehler As Exception = Nothing
+        Oberfläche.Antwort = Function(f)
+                                 If TypeOf f IsNot FormAdressen Then Return False
+                                 Dim fa = DirectCast(f, FormAdressen)
+                                 Try
+                                     Eintippen(fa.DataGridView1, 0, 0, "K-1")
+                                     Dim neu As Integer = fa.DataGridView1.Rows.Count - 1
+                                     Eintippen(fa.DataGridView1, neu, 2, "Neu AG")
+                                     Eintippen(fa.DataGridView1, neu, 3, "Eva")
+                                 Catch ex As Exception
+                                     fehler = ex
+                                 End Try
+                                 fa.ButtonOk.PerformClick()
+                                 Return True
+                             End Function
+        Oberfläche.Ausführen(Sub() h.BearbeitenToolStripMenuItem.PerformClick())
+        Oberfläche.Antwort = Nothing
+        Assert.Null(fehler)
+        Dim tabelle = h.DataSetAdressen.Tables("Adressen")
+        Assert.Equal(2, tabelle.Rows.Count)
+        Assert.Equal("K-1", tabelle.Rows(0)("Kundennummer"))
+        Assert.Equal("Muster GmbH", tabelle.Rows(0)("Firma"))
+        Assert.Equal("Neu AG", tabelle.Rows(1)("Firma"))
+        Assert.Equal("Eva", tabelle.Rows(1)("Vorname"))
+    End Sub
+
     <Fact>
     Public Sub Artikel_aus_der_Liste_füllen_die_nächste_freie_Zeile()
         Oberfläche.Ausführen(Sub()
@@ -108,15 +150,25 @@ Public Class AdressenTests
     <Fact>
     Public Sub Artikelliste_wird_in_FormArtikel_bearbeitet_und_als_Datei_gespeichert_und_geladen()
         Dim datei = Oberfläche.Temp("liste.sfart")
+        Dim fehler As Exception = Nothing
         Oberfläche.Antwort = Function(f)
                                  If TypeOf f IsNot FormArtikel Then Return False
                                  Dim fa = DirectCast(f, FormArtikel)
-                                 Assert.Same(h.DataSetArtikel.Tables("Artikel"), DirectCast(fa.DataGridView1.DataSource, DataSet).Tables(fa.DataGridView1.DataMember))
-                                 h.DataSetArtikel.Tables("Artikel").Rows.Add("B1", "Wartung", 1D, "Std.", 60D, 1)
+                                 Try
+                                     Assert.Same(h.DataSetArtikel.Tables("Artikel"), DirectCast(fa.DataGridView1.DataSource, DataSet).Tables(fa.DataGridView1.DataMember))
+                                     Dim neu As Integer = fa.DataGridView1.Rows.Count - 1
+                                     Eintippen(fa.DataGridView1, neu, 0, "B1")
+                                     Eintippen(fa.DataGridView1, neu, 1, "Wartung")
+                                     Eintippen(fa.DataGridView1, neu, 4, "60")
+                                     Eintippen(fa.DataGridView1, fa.DataGridView1.Rows.Count - 1, 1, "Leim")
+                                 Catch ex As Exception
+                                     fehler = ex
+                                 End Try
                                  fa.ButtonOk.PerformClick()
                                  Return True
                              End Function
         Oberfläche.Ausführen(Sub() h.ArtikelBearbeitenToolStripMenuItem.PerformClick())
+        Assert.Null(fehler)
         Oberfläche.Antwort = Function(f) Oberfläche.DateiDialog(f, datei)
         Oberfläche.Ausführen(Sub() h.ArtikelSpeichernToolStripMenuItem.PerformClick())
         Assert.True(IO.File.Exists(datei))
@@ -124,9 +176,11 @@ Public Class AdressenTests
         Oberfläche.Ausführen(Sub() h.ArtikelLadenToolStripMenuItem.PerformClick())
         Oberfläche.Antwort = Nothing
         Assert.Equal(datei, S.Default.DateiArtikel)
-        Dim zeile = h.DataSetArtikel.Tables("Artikel").Rows(0)
-        Assert.Equal("Wartung", zeile("Name"))
-        Assert.Equal(60D, zeile("Preis"))
+        Dim tabelle = h.DataSetArtikel.Tables("Artikel")
+        Assert.Equal(2, tabelle.Rows.Count)
+        Assert.Equal("Wartung", tabelle.Rows(0)("Name"))
+        Assert.Equal(60D, tabelle.Rows(0)("Preis"))
+        Assert.Equal("Leim", tabelle.Rows(1)("Name"))
     End Sub
 
     <Fact>

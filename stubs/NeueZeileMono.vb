@@ -1,0 +1,55 @@
+' STAND-IN für ein Verhalten der Mono-Laufzeit: Monos DataGridView legt beim Betreten der Zeile für neue
+' Einträge einer gebundenen Tabelle zwei Zeilen an (die erste bleibt leer), bricht dabei die Bearbeitung der
+' vorigen Zeile ab und verliert Getipptes; beim Umbinden in FormAdressen_Load lässt es zudem eine ungebundene
+' Zeile stehen. FormAdressen und FormArtikel zeigen daher statt dieser Zeile eine echte leere Zeile am Ende
+' der Tabelle; wird in sie getippt, folgt eine neue. Beim Schließen wird die Bearbeitung übernommen und die
+' leere Zeile entfernt.
+Friend Class NeueZeileMono
+
+    Private ReadOnly form As Form, raster As DataGridView, tabelle As DataTable
+    Private leer As DataRow
+
+    Public Sub New(ByVal form As Form, ByVal raster As DataGridView, ByVal tabelle As DataTable)
+        Me.form = form
+        Me.raster = raster
+        Me.tabelle = tabelle
+        raster.AllowUserToAddRows = False
+        CType(raster.BindingContext(raster.DataSource, raster.DataMember), CurrencyManager).Refresh()
+        Anhängen()
+        AddHandler tabelle.ColumnChanged, AddressOf Geändert
+        AddHandler form.FormClosing, AddressOf Schließen
+    End Sub
+
+    Private Sub Anhängen()
+        leer = tabelle.NewRow()
+        tabelle.Rows.Add(leer)
+    End Sub
+
+    Private Sub Geändert(ByVal sender As Object, ByVal e As DataColumnChangeEventArgs)
+        If e.Row Is leer Then Anhängen()
+    End Sub
+
+    Private Sub Schließen(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+        raster.EndEdit()
+        RemoveHandler tabelle.ColumnChanged, AddressOf Geändert
+        RemoveHandler form.FormClosing, AddressOf Schließen
+        tabelle.Rows.Remove(leer)
+    End Sub
+
+End Class
+
+Partial Public Class FormAdressen
+
+    Private Sub FormAdressen_MonoNeueZeile(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        Dim zeile As New NeueZeileMono(Me, DataGridView1, FormMain.DataSetAdressen.Tables("Adressen"))
+    End Sub
+
+End Class
+
+Partial Public Class FormArtikel
+
+    Private Sub FormArtikel_MonoNeueZeile(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        Dim zeile As New NeueZeileMono(Me, DataGridView1, FormMain.DataSetArtikel.Tables("Artikel"))
+    End Sub
+
+End Class
