@@ -196,9 +196,12 @@ Public Class DesignTests
     <Fact>
     Public Sub Ansicht_oben_zeigt_die_Seite_in_voller_Breite()
         Dim ganz = Oberfläche.Ausführen(Function() prg.BmpBack.Size)
+        ' Erst ein Dialog der Werkzeugleiste (FormGröße, mit Ok geschlossen), dann die Wahl wie mit der Maus
+        Oberfläche.Ausführen(Sub() h.ToolStripButtonKartengröße.PerformClick())
         Oberfläche.Ausführen(Sub()
-                                 h.ToolStripComboBox1.Focus()
+                                 h.ToolStripComboBox1.DroppedDown = True
                                  h.ToolStripComboBox1.SelectedIndex = 1
+                                 h.ToolStripComboBox1.DroppedDown = False
                              End Sub)
         Dim oben = Oberfläche.Ausführen(Function() prg.BmpBack.Size)
         Assert.Equal(1, prg.ansicht)
