@@ -87,8 +87,16 @@ Public Class HerstellerTests
     End Sub
 
     <Fact>
-    Public Sub Hilfemenü_zeigt_Info_und_übergibt_den_Rest_still_an_das_System()
+    Public Sub Hilfemenü_zeigt_Info_und_öffnet_hilfe_chm_im_Hilfebetrachter()
         Dim info As String = Nothing
+        ' Hilfebetrachter (MONO_HELP_VIEWER): ein Skript, das seine Datei notiert; das Programm läuft in seinem Ordner
+        Dim protokoll = Oberfläche.Temp("hilfebetrachter.txt")
+        Dim betrachter = Oberfläche.Temp("hilfebetrachter.sh")
+        IO.File.WriteAllText(betrachter, "#!/bin/sh" & vbLf & "echo ""$PWD/$1"" > """ & protokoll & """" & vbLf)
+        Process.Start("chmod", "+x """ & betrachter & """").WaitForExit()
+        Dim ordner = Environment.CurrentDirectory
+        Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", betrachter)
+        Environment.CurrentDirectory = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "src", "bin", "Debug", "net48"))
         Oberfläche.Antwort = Function(f)
                                  If TypeOf f IsNot FormInfo Then Return False
                                  With DirectCast(f, FormInfo)
@@ -104,7 +112,16 @@ Public Class HerstellerTests
                                  h.HilfeToolStripMenuItem1.PerformClick()
                              End Sub)
         Oberfläche.Antwort = Nothing
+        Environment.CurrentDirectory = ordner
+        Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", Nothing)
         Assert.Equal("DorsaNia Version 1.0 Sharewareversion", info)
+        Dim ende = Date.Now.AddSeconds(10)
+        Do Until IO.File.Exists(protokoll) OrElse Date.Now > ende
+            Threading.Thread.Sleep(100)
+        Loop
+        Dim hilfe = IO.File.ReadAllText(protokoll).Trim()
+        Assert.Equal("hilfe.chm", IO.Path.GetFileName(hilfe))
+        Assert.Equal("ITSF", Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(hilfe), 0, 4))
         ' Lernvideo: nach der Frage lädt es der Herstellerserver; Monos Process.Start kann es hier keinem
         ' Abspieler übergeben, dann meldet der Handler den Fehler
         Dim video As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "SYDENOR", "DorsaNia1", "DorsaNia.wmv")
