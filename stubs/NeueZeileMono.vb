@@ -14,6 +14,7 @@ Friend Class NeueZeileMono
         Me.raster = raster
         Me.tabelle = tabelle
         raster.AllowUserToAddRows = False
+        ' Zeilen neu aus der Tabelle lesen; so fällt die ungebundene Zeile aus dem Umbinden weg
         CType(raster.BindingContext(raster.DataSource, raster.DataMember), CurrencyManager).Refresh()
         Anhängen()
         AddHandler tabelle.ColumnChanged, AddressOf Geändert

@@ -93,6 +93,25 @@ Public Class AdressenTests
         g.FindForm().Refresh()
     End Sub
 
+    ''' <summary>Öffnet den Dialog über den Menüpunkt, tippt in sein Raster und schließt ihn mit Ok.</summary>
+    Private Shared Sub ImRasterBearbeiten(ByVal menü As ToolStripMenuItem, ByVal tippen As Action(Of DataGridView))
+        Dim fehler As Exception = Nothing
+        Oberfläche.Antwort = Function(f)
+                                 Dim g = Oberfläche.Steuerelemente(f).OfType(Of DataGridView)().FirstOrDefault()
+                                 If g Is Nothing Then Return False
+                                 Try
+                                     tippen(g)
+                                 Catch ex As Exception
+                                     fehler = ex
+                                 End Try
+                                 Oberfläche.Knöpfe(f).First(Function(b) b.Text = "Ok").PerformClick()
+                                 Return True
+                             End Function
+        Oberfläche.Ausführen(Sub() menü.PerformClick())
+        Oberfläche.Antwort = Nothing
+        Assert.Null(fehler)
+    End Sub
+
     <Fact>
     Public Sub Adressen_werden_in_FormAdressen_im_Raster_geändert_und_ergänzt()
         Oberfläche.Ausführen(Sub()
@@ -100,24 +119,12 @@ Public Class AdressenTests
                                  h.TextBoxKundennummer.Text = ""
                                  h.ButtonAdresseHinzufügen.PerformClick()
                              End Sub)
-        Dim fehler As Exception = Nothing
-        Oberfläche.Antwort = Function(f)
-                                 If TypeOf f IsNot FormAdressen Then Return False
-                                 Dim fa = DirectCast(f, FormAdressen)
-                                 Try
-                                     Eintippen(fa.DataGridView1, 0, 0, "K-1")
-                                     Dim neu As Integer = fa.DataGridView1.Rows.Count - 1
-                                     Eintippen(fa.DataGridView1, neu, 2, "Neu AG")
-                                     Eintippen(fa.DataGridView1, neu, 3, "Eva")
-                                 Catch ex As Exception
-                                     fehler = ex
-                                 End Try
-                                 fa.ButtonOk.PerformClick()
-                                 Return True
-                             End Function
-        Oberfläche.Ausführen(Sub() h.BearbeitenToolStripMenuItem.PerformClick())
-        Oberfläche.Antwort = Nothing
-        Assert.Null(fehler)
+        ImRasterBearbeiten(h.BearbeitenToolStripMenuItem, Sub(g)
+                                                              Eintippen(g, 0, 0, "K-1")
+                                                              Dim neu As Integer = g.Rows.Count - 1
+                                                              Eintippen(g, neu, 2, "Neu AG")
+                                                              Eintippen(g, neu, 3, "Eva")
+                                                          End Sub)
         Dim tabelle = h.DataSetAdressen.Tables("Adressen")
         Assert.Equal(2, tabelle.Rows.Count)
         Assert.Equal("K-1", tabelle.Rows(0)("Kundennummer"))
@@ -150,25 +157,14 @@ Public Class AdressenTests
     <Fact>
     Public Sub Artikelliste_wird_in_FormArtikel_bearbeitet_und_als_Datei_gespeichert_und_geladen()
         Dim datei = Oberfläche.Temp("liste.sfart")
-        Dim fehler As Exception = Nothing
-        Oberfläche.Antwort = Function(f)
-                                 If TypeOf f IsNot FormArtikel Then Return False
-                                 Dim fa = DirectCast(f, FormArtikel)
-                                 Try
-                                     Assert.Same(h.DataSetArtikel.Tables("Artikel"), DirectCast(fa.DataGridView1.DataSource, DataSet).Tables(fa.DataGridView1.DataMember))
-                                     Dim neu As Integer = fa.DataGridView1.Rows.Count - 1
-                                     Eintippen(fa.DataGridView1, neu, 0, "B1")
-                                     Eintippen(fa.DataGridView1, neu, 1, "Wartung")
-                                     Eintippen(fa.DataGridView1, neu, 4, "60")
-                                     Eintippen(fa.DataGridView1, fa.DataGridView1.Rows.Count - 1, 1, "Leim")
-                                 Catch ex As Exception
-                                     fehler = ex
-                                 End Try
-                                 fa.ButtonOk.PerformClick()
-                                 Return True
-                             End Function
-        Oberfläche.Ausführen(Sub() h.ArtikelBearbeitenToolStripMenuItem.PerformClick())
-        Assert.Null(fehler)
+        ImRasterBearbeiten(h.ArtikelBearbeitenToolStripMenuItem, Sub(g)
+                                                                     Assert.Same(h.DataSetArtikel.Tables("Artikel"), DirectCast(g.DataSource, DataSet).Tables(g.DataMember))
+                                                                     Dim neu As Integer = g.Rows.Count - 1
+                                                                     Eintippen(g, neu, 0, "B1")
+                                                                     Eintippen(g, neu, 1, "Wartung")
+                                                                     Eintippen(g, neu, 4, "60")
+                                                                     Eintippen(g, g.Rows.Count - 1, 1, "Leim")
+                                                                 End Sub)
         Oberfläche.Antwort = Function(f) Oberfläche.DateiDialog(f, datei)
         Oberfläche.Ausführen(Sub() h.ArtikelSpeichernToolStripMenuItem.PerformClick())
         Assert.True(IO.File.Exists(datei))
