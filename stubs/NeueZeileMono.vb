@@ -30,6 +30,11 @@ Friend Class NeueZeileMono
         If e.Row Is leer Then Anhängen()
     End Sub
 
+    Public Function IstLeer(ByVal zeile As Integer) As Boolean
+        Dim gebunden = If(zeile < 0, Nothing, TryCast(raster.Rows(zeile).DataBoundItem, DataRowView))
+        Return gebunden IsNot Nothing AndAlso gebunden.Row Is leer
+    End Function
+
     Private Sub Schließen(ByVal sender As Object, ByVal e As FormClosingEventArgs)
         raster.EndEdit()
         RemoveHandler tabelle.ColumnChanged, AddressOf Geändert
@@ -41,8 +46,18 @@ End Class
 
 Partial Public Class FormAdressen
 
+    Private neueZeile As NeueZeileMono
+
     Private Sub FormAdressen_MonoNeueZeile(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        Dim zeile As New NeueZeileMono(Me, DataGridView1, FormMain.DataSetAdressen.Tables("Adressen"))
+        neueZeile = New NeueZeileMono(Me, DataGridView1, FormMain.DataSetAdressen.Tables("Adressen"))
+        ' Ein Doppelklick auf die leere Zeile wählt wie einer auf Monos Zeile für neue Einträge keine Adresse
+        RemoveHandler DataGridView1.CellDoubleClick, AddressOf DataGridView1_CellDoubleClick
+        RemoveHandler DataGridView1.CellDoubleClick, AddressOf DataGridView1_MonoDoppelklick
+        AddHandler DataGridView1.CellDoubleClick, AddressOf DataGridView1_MonoDoppelklick
+    End Sub
+
+    Private Sub DataGridView1_MonoDoppelklick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+        If Not neueZeile.IstLeer(e.RowIndex) Then DataGridView1_CellDoubleClick(sender, e)
     End Sub
 
 End Class
