@@ -14,7 +14,8 @@ Public Class DataSetAdressen
         t.PrimaryKey = New DataColumn() {id}
         For Each name In New String() {"Anrede", "Firma", "Vorname", "Nachname", "Position", "Postfach", "Straße", "Land", "Postleitzahl", "Ort", "Kategorie", "Kundennummer", "Listenanzeige",
                                        "LieferAnrede", "LieferFirma", "LieferVorname", "LieferNachname", "LieferPosition", "LieferPostfach", "LieferStraße", "LieferLand", "LieferPostleitzahl", "LieferOrt"}
-            t.Columns.Add(name, GetType(String))
+            ' Nicht getippter Text ist "", nicht DBNull: die Leser einer Adresse wandeln jede Zelle mit CStr
+            t.Columns.Add(name, GetType(String)).DefaultValue = ""
         Next
         Tables.Add(t)
     End Sub

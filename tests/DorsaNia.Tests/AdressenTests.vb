@@ -124,6 +124,8 @@ Public Class AdressenTests
                                                               Dim neu As Integer = g.Rows.Count - 1
                                                               Eintippen(g, neu, 2, "Neu AG")
                                                               Eintippen(g, neu, 3, "Eva")
+                                                              ' Doppelklick auf die getippte Zeile, Kundennummer und Name blieben leer
+                                                              Oberfläche.Auslösen(g, "OnCellDoubleClick", New DataGridViewCellEventArgs(2, neu))
                                                           End Sub)
         Dim tabelle = h.DataSetAdressen.Tables("Adressen")
         Assert.Equal(2, tabelle.Rows.Count)
@@ -131,6 +133,10 @@ Public Class AdressenTests
         Assert.Equal("Muster GmbH", tabelle.Rows(0)("Firma"))
         Assert.Equal("Neu AG", tabelle.Rows(1)("Firma"))
         Assert.Equal("Eva", tabelle.Rows(1)("Vorname"))
+        Assert.Equal("Neu AG", S.Default.AdrFirma)
+        Assert.Equal("Eva", S.Default.AdrVorname)
+        Assert.Equal("", S.Default.AdrName)
+        Assert.Equal("", Oberfläche.Ausführen(Function() h.TextBoxKundennummer.Text))
     End Sub
 
     <Fact>
