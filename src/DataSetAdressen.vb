@@ -14,7 +14,7 @@ Public Class DataSetAdressen
         t.PrimaryKey = New DataColumn() {id}
         For Each name In New String() {"Anrede", "Firma", "Vorname", "Nachname", "Position", "Postfach", "Straße", "Land", "Postleitzahl", "Ort", "Kategorie", "Kundennummer", "Listenanzeige",
                                        "LieferAnrede", "LieferFirma", "LieferVorname", "LieferNachname", "LieferPosition", "LieferPostfach", "LieferStraße", "LieferLand", "LieferPostleitzahl", "LieferOrt"}
-            ' Nicht getippter Text ist "", nicht DBNull: die Leser einer Adresse wandeln jede Zelle mit CStr
+            ' Nicht getippter Text ist "", nicht DBNull, und wird als leeres Element gespeichert
             t.Columns.Add(name, GetType(String)).DefaultValue = ""
         Next
         Tables.Add(t)

@@ -19,19 +19,20 @@ Public Class FormAdressen
         prg.SelectedAdresse = CInt(lrvi("Id"))
 
         ' Cell indexes follow the designer column order: 0 Kundennummer, 1 Anrede, 2 Firma through
-        ' 10 Ort, 21 Kategorie. Reordering the columns breaks this mapping.
-        FormMain.TextBoxKundennummer.Text = CStr(DataGridView1.Rows(e.RowIndex).Cells(0).Value)
-        FormMain.TextBoxAbsFirma.Text = CStr(DataGridView1.Rows(e.RowIndex).Cells(2).Value)
-        FormMain.TextBoxAbsVorname.Text = CStr(DataGridView1.Rows(e.RowIndex).Cells(3).Value)
-        FormMain.TextBoxAbsName.Text = CStr(DataGridView1.Rows(e.RowIndex).Cells(4).Value)
-        FormMain.TextBoxAbsPos.Text = CStr(DataGridView1.Rows(e.RowIndex).Cells(5).Value)
-        FormMain.TextBoxAbsPostfach.Text = CStr(DataGridView1.Rows(e.RowIndex).Cells(6).Value)
-        FormMain.TextBoxAbsStraße.Text = CStr(DataGridView1.Rows(e.RowIndex).Cells(7).Value)
-        FormMain.TextBoxAbsLand.Text = CStr(DataGridView1.Rows(e.RowIndex).Cells(8).Value)
-        FormMain.TextBoxAbsPLZ.Text = CStr(DataGridView1.Rows(e.RowIndex).Cells(9).Value)
-        FormMain.TextBoxAbsOrt.Text = CStr(DataGridView1.Rows(e.RowIndex).Cells(10).Value)
-        FormMain.ComboBoxAnrede.Text = CStr(DataGridView1.Rows(e.RowIndex).Cells(1).Value)
-        FormMain.ComboBoxKategorie.Text = CStr(DataGridView1.Rows(e.RowIndex).Cells(21).Value)
+        ' 10 Ort, 21 Kategorie. Reordering the columns breaks this mapping. Convert.ToString gives ""
+        ' for an empty (DBNull) cell, e.g. an element missing in a loaded address file.
+        FormMain.TextBoxKundennummer.Text = Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(0).Value)
+        FormMain.TextBoxAbsFirma.Text = Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(2).Value)
+        FormMain.TextBoxAbsVorname.Text = Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(3).Value)
+        FormMain.TextBoxAbsName.Text = Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(4).Value)
+        FormMain.TextBoxAbsPos.Text = Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(5).Value)
+        FormMain.TextBoxAbsPostfach.Text = Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(6).Value)
+        FormMain.TextBoxAbsStraße.Text = Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(7).Value)
+        FormMain.TextBoxAbsLand.Text = Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(8).Value)
+        FormMain.TextBoxAbsPLZ.Text = Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(9).Value)
+        FormMain.TextBoxAbsOrt.Text = Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(10).Value)
+        FormMain.ComboBoxAnrede.Text = Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(1).Value)
+        FormMain.ComboBoxKategorie.Text = Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(21).Value)
 
 
         Me.Close()

@@ -2,13 +2,16 @@ Public Class FormBild
 
     Private Sub ButtonDurchsuchen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDurchsuchen.Click
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
-            ' The path is saved before loading, so a file that fails to load still replaces
-            ' Bildpfad while prg.Bild keeps its old image.
-            My.Settings.Bildpfad = OpenFileDialog1.FileName
+            ' The path is saved after loading, so a file that fails to load keeps Bildpfad and
+            ' prg.Bild together. The replaced image is released.
             Try
-                prg.Bild = Image.FromFile(My.Settings.Bildpfad)
+                Dim altesBild As Image = prg.Bild
+                prg.Bild = Image.FromFile(OpenFileDialog1.FileName)
+                My.Settings.Bildpfad = OpenFileDialog1.FileName
                 PictureBoxVorschau.BackgroundImage = prg.Bild
+                If altesBild IsNot Nothing Then altesBild.Dispose()
             Catch exe As System.Exception
+                MessageBox.Show(exe.Message)
             End Try
         End If
         ' This runs even when the file dialog is cancelled, so the card is rebuilt with the

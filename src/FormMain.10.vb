@@ -26,12 +26,13 @@ Partial Public Class FormMain
             ' The directory is remembered as soon as the dialog is confirmed, even if writing then
             ' fails.
             My.Settings.Verzeichnis = IO.Path.GetDirectoryName(tSaveFile.FileName)
+            Dim FS_OBJ As FileStream = Nothing
             Try
                 ' Every Write below fixes the next field of the .sfdesign layout, so order and
                 ' type define the file. A reader must take the fields back in exactly this
                 ' sequence with matching types. Inserting, dropping or retyping a field shifts
-                ' everything after it.
-                Dim FS_OBJ As New FileStream(tSaveFile.FileName, FileMode.OpenOrCreate, FileAccess.Write)
+                ' everything after it. FileMode.Create empties an existing file first.
+                FS_OBJ = New FileStream(tSaveFile.FileName, FileMode.Create, FileAccess.Write)
                 Dim BW_OBJ As New BinaryWriter(FS_OBJ)
                 ' Write(String) stores the UTF-8 byte count as a 7-bit encoded length, then the
                 ' bytes. For example, "Straße" is 7 bytes, so it is written as 07 plus those 7
@@ -298,7 +299,8 @@ Partial Public Class FormMain
                 FS_OBJ.Close()
             Catch ex As Exception
                 ' Any failure during writing ends up here. Whatever was written up to that point
-                ' is left in the file.
+                ' is left in the file, and the file is closed.
+                If FS_OBJ IsNot Nothing Then FS_OBJ.Close()
                 MessageBox.Show(ex.Message)
             End Try
         End If
@@ -358,21 +360,21 @@ Partial Public Class FormMain
             ' The address id is taken from the bound DataRowView, not from a visible cell. The
             ' text fields below instead depend on the grid's column order: 0 Firma, 1 Nachname, 2
             ' Vorname, up to 11 Kundennummer. Reordering the grid columns changes which field
-            ' lands where.
+            ' lands where. Convert.ToString gives "" for an empty (DBNull) cell.
             Dim row As DataRowView = Me.DataGridView1.SelectedRows(0).DataBoundItem
             prg.SelectedAdresse = CInt(row("Id"))
-            TextBoxAbsFirma.Text = CStr(Me.DataGridView1.SelectedRows(0).Cells(0).Value)
-            TextBoxAbsVorname.Text = Me.DataGridView1.SelectedRows(0).Cells(2).Value
-            TextBoxAbsName.Text = Me.DataGridView1.SelectedRows(0).Cells(1).Value
-            TextBoxAbsPos.Text = Me.DataGridView1.SelectedRows(0).Cells(3).Value
-            TextBoxAbsPostfach.Text = Me.DataGridView1.SelectedRows(0).Cells(4).Value
-            TextBoxAbsStraße.Text = Me.DataGridView1.SelectedRows(0).Cells(5).Value
-            TextBoxAbsLand.Text = Me.DataGridView1.SelectedRows(0).Cells(6).Value
-            TextBoxAbsPLZ.Text = Me.DataGridView1.SelectedRows(0).Cells(7).Value
-            TextBoxAbsOrt.Text = Me.DataGridView1.SelectedRows(0).Cells(8).Value
-            ComboBoxAnrede.Text = Me.DataGridView1.SelectedRows(0).Cells(9).Value
-            ComboBoxKategorie.Text = Me.DataGridView1.SelectedRows(0).Cells(10).Value
-            TextBoxKundennummer.Text = Me.DataGridView1.SelectedRows(0).Cells(11).Value
+            TextBoxAbsFirma.Text = Convert.ToString(Me.DataGridView1.SelectedRows(0).Cells(0).Value)
+            TextBoxAbsVorname.Text = Convert.ToString(Me.DataGridView1.SelectedRows(0).Cells(2).Value)
+            TextBoxAbsName.Text = Convert.ToString(Me.DataGridView1.SelectedRows(0).Cells(1).Value)
+            TextBoxAbsPos.Text = Convert.ToString(Me.DataGridView1.SelectedRows(0).Cells(3).Value)
+            TextBoxAbsPostfach.Text = Convert.ToString(Me.DataGridView1.SelectedRows(0).Cells(4).Value)
+            TextBoxAbsStraße.Text = Convert.ToString(Me.DataGridView1.SelectedRows(0).Cells(5).Value)
+            TextBoxAbsLand.Text = Convert.ToString(Me.DataGridView1.SelectedRows(0).Cells(6).Value)
+            TextBoxAbsPLZ.Text = Convert.ToString(Me.DataGridView1.SelectedRows(0).Cells(7).Value)
+            TextBoxAbsOrt.Text = Convert.ToString(Me.DataGridView1.SelectedRows(0).Cells(8).Value)
+            ComboBoxAnrede.Text = Convert.ToString(Me.DataGridView1.SelectedRows(0).Cells(9).Value)
+            ComboBoxKategorie.Text = Convert.ToString(Me.DataGridView1.SelectedRows(0).Cells(10).Value)
+            TextBoxKundennummer.Text = Convert.ToString(Me.DataGridView1.SelectedRows(0).Cells(11).Value)
         End If
     End Sub
 
@@ -418,10 +420,14 @@ Partial Public Class FormMain
         End If
         tSaveFile.FileName = IO.Path.GetFileName(My.Settings.DateiAdressen)
         If tSaveFile.ShowDialog = DialogResult.OK Then
-            DataSetAdressen.WriteXml(tSaveFile.FileName)
-            ' This is reached only if WriteXml did not throw, so the remembered path always refers
-            ' to a file that was written.
-            My.Settings.DateiAdressen = tSaveFile.FileName
+            Try
+                DataSetAdressen.WriteXml(tSaveFile.FileName)
+                ' This is reached only if WriteXml did not throw, so the remembered path always
+                ' refers to a file that was written.
+                My.Settings.DateiAdressen = tSaveFile.FileName
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
         End If
     End Sub
 
@@ -458,8 +464,12 @@ Partial Public Class FormMain
         End If
         tSaveFile.FileName = IO.Path.GetFileName(My.Settings.DateiArtikel)
         If tSaveFile.ShowDialog = DialogResult.OK Then
-            DataSetArtikel.WriteXml(tSaveFile.FileName)
-            My.Settings.DateiArtikel = tSaveFile.FileName
+            Try
+                DataSetArtikel.WriteXml(tSaveFile.FileName)
+                My.Settings.DateiArtikel = tSaveFile.FileName
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
         End If
     End Sub
 

@@ -21,18 +21,19 @@ Partial Public Class FormMain
          Dim Rows = CType(DataGridView1.SelectedRows(0).DataBoundItem, DataRowView)
          prg.SelectedAdresse = CInt(Rows("Id"))
 
-         TextBoxAbsFirma.Text = CStr(DataGridView1.SelectedRows(0).Cells(0).Value)
-         TextBoxAbsVorname.Text = CStr(DataGridView1.SelectedRows(0).Cells(2).Value)
-         TextBoxAbsName.Text = CStr(DataGridView1.SelectedRows(0).Cells(1).Value)
-         TextBoxAbsPos.Text = CStr(DataGridView1.SelectedRows(0).Cells(3).Value)
-         TextBoxAbsPostfach.Text = CStr(DataGridView1.SelectedRows(0).Cells(4).Value)
-         TextBoxAbsStraße.Text = CStr(DataGridView1.SelectedRows(0).Cells(5).Value)
-         TextBoxAbsLand.Text = CStr(DataGridView1.SelectedRows(0).Cells(6).Value)
-         TextBoxAbsPLZ.Text = CStr(DataGridView1.SelectedRows(0).Cells(7).Value)
-         TextBoxAbsOrt.Text = CStr(DataGridView1.SelectedRows(0).Cells(8).Value)
-         ComboBoxAnrede.Text = CStr(DataGridView1.SelectedRows(0).Cells(9).Value)
-         ComboBoxKategorie.Text = CStr(DataGridView1.SelectedRows(0).Cells(10).Value)
-         TextBoxKundennummer.Text = CStr(DataGridView1.SelectedRows(0).Cells(11).Value)
+         ' Convert.ToString: eine leere Zelle (DBNull) gibt ""
+         TextBoxAbsFirma.Text = Convert.ToString(DataGridView1.SelectedRows(0).Cells(0).Value)
+         TextBoxAbsVorname.Text = Convert.ToString(DataGridView1.SelectedRows(0).Cells(2).Value)
+         TextBoxAbsName.Text = Convert.ToString(DataGridView1.SelectedRows(0).Cells(1).Value)
+         TextBoxAbsPos.Text = Convert.ToString(DataGridView1.SelectedRows(0).Cells(3).Value)
+         TextBoxAbsPostfach.Text = Convert.ToString(DataGridView1.SelectedRows(0).Cells(4).Value)
+         TextBoxAbsStraße.Text = Convert.ToString(DataGridView1.SelectedRows(0).Cells(5).Value)
+         TextBoxAbsLand.Text = Convert.ToString(DataGridView1.SelectedRows(0).Cells(6).Value)
+         TextBoxAbsPLZ.Text = Convert.ToString(DataGridView1.SelectedRows(0).Cells(7).Value)
+         TextBoxAbsOrt.Text = Convert.ToString(DataGridView1.SelectedRows(0).Cells(8).Value)
+         ComboBoxAnrede.Text = Convert.ToString(DataGridView1.SelectedRows(0).Cells(9).Value)
+         ComboBoxKategorie.Text = Convert.ToString(DataGridView1.SelectedRows(0).Cells(10).Value)
+         TextBoxKundennummer.Text = Convert.ToString(DataGridView1.SelectedRows(0).Cells(11).Value)
       End If
 
    End Sub
@@ -92,6 +93,7 @@ Partial Public Class FormMain
    Private Sub ButtonUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUpdate.Click
       Dim frmNew = New FormUpdate
       frmNew.ShowDialog()
+      frmNew.Dispose()
    End Sub
 
    'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.

@@ -7,13 +7,18 @@ Partial Public Class FormMain
         InitializeComponent()
     End Sub
 
+    ' Adress- und Artikeldatei, die beim Start nicht gelesen werden konnte: Beenden überschreibt sie nicht
+    Private DateiAdressenUngelesen As String = ""
+    Private DateiArtikelUngelesen As String = ""
+
     Private Sub FormMain_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
     End Sub
 
     ''' <summary>
-    ''' All steps share one Try. A failure stops every later step, for example the article XML is
-    ''' not written if the address write fails. The error is shown and the form still closes.
+    ''' Settings and dialogs, the address XML and the article XML each have their own Try, so a
+    ''' failure stops no later save. The error is shown and the form still closes. A file that
+    ''' could not be read at start is not overwritten.
     ''' </summary>
     Private Sub FormMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
@@ -26,9 +31,16 @@ Partial Public Class FormMain
                 Dim werbung As New FormWerbung
                 werbung.ShowDialog()
             End If
-
-            DataSetAdressen.WriteXml(My.Settings.DateiAdressen)
-            DataSetArtikel.WriteXml(My.Settings.DateiArtikel)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        Try
+            If My.Settings.DateiAdressen <> DateiAdressenUngelesen Then DataSetAdressen.WriteXml(My.Settings.DateiAdressen)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        Try
+            If My.Settings.DateiArtikel <> DateiArtikelUngelesen Then DataSetArtikel.WriteXml(My.Settings.DateiArtikel)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -83,16 +95,19 @@ Partial Public Class FormMain
 
         ' Vorlage lade
         Try
-            ' A missing or unreadable file leaves the data set empty. Read errors are ignored.
+            ' A missing file leaves the data set empty. An unreadable one is reported and kept
+            ' as it is when the program closes.
             If File.Exists(My.Settings.DateiAdressen) Then DataSetAdressen.ReadXml(My.Settings.DateiAdressen)
         Catch ex As Exception
-
+            DateiAdressenUngelesen = My.Settings.DateiAdressen
+            MessageBox.Show(ex.Message)
         End Try
 
         Try
             If File.Exists(My.Settings.DateiArtikel) Then DataSetArtikel.ReadXml(My.Settings.DateiArtikel)
         Catch ex As Exception
-
+            DateiArtikelUngelesen = My.Settings.DateiArtikel
+            MessageBox.Show(ex.Message)
         End Try
 
         ' GetUpperBound returns the last index, so Muster holds GetUpperBound + 1 patterns. The
@@ -119,6 +134,7 @@ Partial Public Class FormMain
         ' These are pixels per millimetre. At 96 dpi, 96 / 25.4 ≈ 3.78.
         prg.mmX = g.DpiX / 25.4F
         prg.mmY = g.DpiY / 25.4F
+        g.Dispose()
 
         ' The setting holds a tenth of the slider position, so 0.7 shows as 7. The result must lie
         ' within the slider's Minimum and Maximum, otherwise the assignment throws.
@@ -148,15 +164,14 @@ Partial Public Class FormMain
         'Updatefunktion
         My.Settings.ProgrammStartAnzahl += 1
         prg.GetUpdate()
-        ' Val compares versions as numbers. "1.10" reads as 1.1 and therefore counts as older than
-        ' "1.9".
-        If Val(My.Settings.UpdateVorhanden) > Val(My.Settings.Programmversion) Then
+        ' Versions compare part by part, so "1.10" is newer than "1.9".
+        If prg.Neuer(My.Settings.UpdateVorhanden, My.Settings.Programmversion) Then
             ' The update dialog appears on at most three starts (counter 0, 1, 2). The button
             ' below stays visible as long as a newer version is reported.
             If My.Settings.UpdateZähler < 3 Then Dim updateW As New FormUpdate : updateW.ShowDialog() : My.Settings.UpdateZähler += 1
 
         End If
-        If Val(My.Settings.UpdateVorhanden) > Val(My.Settings.Programmversion) Then ButtonUpdate.Visible = True
+        If prg.Neuer(My.Settings.UpdateVorhanden, My.Settings.Programmversion) Then ButtonUpdate.Visible = True
 
         If prg.vollversion And My.Settings.NichtGezahlt Then
             prg.GetUpdate()
@@ -192,6 +207,7 @@ Partial Public Class FormMain
         Bereich.Height = PanelMusterBild.Height
         Dim b As New LinearGradientBrush(Bereich, Color.FromArgb(100, 100, 100), Color.FromArgb(200, 200, 200), LinearGradientMode.Vertical)
         b.SetBlendTriangularShape(0.2F)
+        b.Dispose()
         e.Graphics.PageUnit = GraphicsUnit.Pixel
         ' Example: a 750 px wide PanelMusterBild gives Bereich 600, and (600 \ 2 - 80 - 30) \ 70 =
         ' 2, so two neighbours are drawn on each side. A width below 370 gives zero or less, and
@@ -216,6 +232,7 @@ Partial Public Class FormMain
         Bereich.Height = PanelMusterBild.Height
         Dim b As New LinearGradientBrush(Bereich, Color.FromArgb(100, 100, 100), Color.FromArgb(200, 200, 200), LinearGradientMode.Vertical)
         b.SetBlendTriangularShape(0.2F)
+        b.Dispose()
         e.Graphics.PageUnit = GraphicsUnit.Pixel
         anzahlMusterbuttons = (((Bereich.Width \ 2) - 80) - 30) \ 70
         For i = 1 To anzahlMusterbuttons
@@ -278,17 +295,16 @@ Partial Public Class FormMain
             FormDrucken.setParameter()
             Select Case prg.ansicht
                 Case 0
-                    ' Case 0 centres the text bitmap, 1 puts it at the top and 2 at the bottom. In
-                    ' all three cases the black frame is drawn at the centred position with the
-                    ' height of BmpBack.
+                    ' Case 0 centres the text bitmap, 1 puts it at the top and 2 at the bottom. The
+                    ' black frame is drawn around it with the height of BmpBack.
                     e.Graphics.DrawImage(prg.BmpText, PictureBox1.Width \ 2 - prg.BmpText.Width \ 2 - 2, PictureBox1.Height \ 2 - prg.BmpText.Height \ 2 - 2) 'Landscape
                     e.Graphics.DrawRectangle(Pens.Black, PictureBox1.Width \ 2 - prg.BmpText.Width \ 2 - 2, PictureBox1.Height \ 2 - prg.BmpText.Height \ 2 - 2, prg.BmpText.Width, prg.BmpBack.Height)
                 Case 1
                     e.Graphics.DrawImage(prg.BmpText, PictureBox1.Width \ 2 - prg.BmpText.Width \ 2 - 2, 2) 'oben
-                    e.Graphics.DrawRectangle(Pens.Black, PictureBox1.Width \ 2 - prg.BmpText.Width \ 2 - 2, PictureBox1.Height \ 2 - prg.BmpText.Height \ 2 - 2, prg.BmpText.Width, prg.BmpBack.Height)
+                    e.Graphics.DrawRectangle(Pens.Black, PictureBox1.Width \ 2 - prg.BmpText.Width \ 2 - 2, 2, prg.BmpText.Width, prg.BmpBack.Height)
                 Case 2
                     e.Graphics.DrawImage(prg.BmpText, PictureBox1.Width \ 2 - prg.BmpText.Width \ 2 - 2, PictureBox1.Height - prg.BmpText.Height - 2) 'unten
-                    e.Graphics.DrawRectangle(Pens.Black, PictureBox1.Width \ 2 - prg.BmpText.Width \ 2 - 2, PictureBox1.Height \ 2 - prg.BmpText.Height \ 2 - 2, prg.BmpText.Width, prg.BmpBack.Height)
+                    e.Graphics.DrawRectangle(Pens.Black, PictureBox1.Width \ 2 - prg.BmpText.Width \ 2 - 2, PictureBox1.Height - prg.BmpText.Height - 2, prg.BmpText.Width, prg.BmpBack.Height)
             End Select
 
         End If

@@ -47,10 +47,11 @@ Partial Public Class FormMain
             ' The folder is remembered as soon as the dialog is confirmed, before writing. It is
             ' kept even if the write below fails.
             My.Settings.Verzeichnis = System.IO.Path.GetDirectoryName(dlg.FileName)
+            Dim _datei As FileStream = Nothing
             Try
-                ' The writer and the stream are only closed in the normal path below. An exception
-                ' jumps to the Catch with the file still open.
-                Dim _datei As New FileStream(dlg.FileName, FileMode.OpenOrCreate, FileAccess.Write)
+                ' FileMode.Create empties an existing file, so no bytes of a longer old record
+                ' remain. The Catch closes the stream too.
+                _datei = New FileStream(dlg.FileName, FileMode.Create, FileAccess.Write)
                 ' BinaryWriter writes each String with a length prefix, and each Boolean as one
                 ' byte. Integer and Single values take four bytes each. The record's layout
                 ' therefore depends on the exact type of every setting written.
@@ -466,6 +467,7 @@ Partial Public Class FormMain
             Catch ex As Exception
                 ' Any error ends the save at the point where it happened and is only shown as a
                 ' message. Fields written up to that point stay in the file.
+                If _datei IsNot Nothing Then _datei.Close()
                 MessageBox.Show(ex.Message)
             End Try
         End If

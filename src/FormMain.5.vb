@@ -22,11 +22,12 @@ Partial Public Class FormMain
             ' The file name is stored before reading, so it stays set even when the load fails.
             My.Settings.DateiRechnung = OpenFileDialog.FileName
 
+            Dim fs As FileStream = Nothing
             Try
                 ' The reader only moves forward. Each ReadString takes a length prefix plus text,
                 ' each ReadDecimal 16 bytes, each ReadSingle and ReadInt32 4 bytes, and each
                 ' ReadBoolean 1 byte.
-                Dim fs = New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
+                fs = New FileStream(OpenFileDialog.FileName, FileMode.Open, FileAccess.Read)
                 Dim binReader = New BinaryReader(fs)
 
                 My.Settings.AdrFirma = binReader.ReadString
@@ -726,7 +727,8 @@ Partial Public Class FormMain
             Catch ex As Exception
                 ' Any failure lands here, such as a truncated file ending in EndOfStreamException
                 ' or a bad font. Settings read before the failure stay changed and are not rolled
-                ' back.
+                ' back. The file is closed.
+                If fs IsNot Nothing Then fs.Close()
                 MessageBox.Show(ex.Message)
             End Try
 

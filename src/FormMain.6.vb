@@ -126,10 +126,10 @@ Partial Public Class FormMain
                         prg.createVisitenkarte()
                     Catch ex As Exception
                         MessageBox.Show(ex.Message)
-                        ' Shrinks the array back when the thumbnail cannot be loaded as a bitmap,
-                        ' so no empty slot i is left. The files stay on disk and the loop goes on
-                        ' with the next number.
-                        ReDim Preserve prg.Muster(i - 1)
+                        ' A thumbnail that cannot be loaded as a bitmap gets a blank image, so no
+                        ' empty slot i is left and slot i still holds pattern i. The files stay on
+                        ' disk and the loop goes on with the next number.
+                        prg.Muster(i) = New Bitmap(50, 50)
                     End Try
                 End If
             Next
@@ -400,10 +400,9 @@ Partial Public Class FormMain
                 End If
             End While
             If ganz <> "" Then
-                ' CInt throws an OverflowException when the trailing digits exceed
-                ' Integer.MaxValue, for example a run of eleven digits. Text with no trailing
-                ' digit leaves ganz empty, and the number stays unchanged.
-                Dim i As Integer = CInt(ganz)
+                ' CLng takes up to 18 trailing digits, e.g. a date-based "20261215001". Text with
+                ' no trailing digit leaves ganz empty, and the number stays unchanged.
+                Dim i As Long = CLng(ganz)
                 i = i + 1
                 Dim output As String = CStr(i)
                 ' Keeps the width of the original digit run. "RE-0099" splits into "RE-" and
@@ -429,7 +428,7 @@ Partial Public Class FormMain
                 End If
             End While
             If ganz <> "" Then
-                Dim i As Integer = CInt(ganz)
+                Dim i As Long = CLng(ganz)
                 i = i + 1
                 Dim output As String = CStr(i)
                 If Len(output) < Len(ganz) Then
@@ -474,7 +473,7 @@ Partial Public Class FormMain
             End If
         End While
         If ganz <> "" Then
-            Dim i As Integer = CInt(ganz)
+            Dim i As Long = CLng(ganz)
             i = i + 1
             Dim output As String = CStr(i)
             If Len(output) < Len(ganz) Then
@@ -494,7 +493,7 @@ Partial Public Class FormMain
             End If
         End While
         If ganz <> "" Then
-            Dim i As Integer = CInt(ganz)
+            Dim i As Long = CLng(ganz)
             i = i + 1
             Dim output As String = CStr(i)
             If Len(output) < Len(ganz) Then

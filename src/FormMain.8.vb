@@ -18,6 +18,7 @@ Partial Public Class FormMain
             Dim LGB As New LinearGradientBrush(R, Color.FromArgb(100, 100, 100), Color.FromArgb(200, 200, 200), _
                           LinearGradientMode.Vertical)
             LGB.SetBlendTriangularShape(0.2)
+            LGB.Dispose()
             e.Graphics.PageUnit = GraphicsUnit.Pixel
 
             ' Thumbnails per side from the panel width. Example: width 850 gives R.Width 700, then
@@ -85,6 +86,7 @@ Partial Public Class FormMain
             Dim LGB As New LinearGradientBrush(R, Color.FromArgb(150, 150, 150), Color.FromArgb(200, 200, 200), _
                           LinearGradientMode.Vertical)
             LGB.SetBlendTriangularShape(0.2)
+            LGB.Dispose()
             e.Graphics.PageUnit = GraphicsUnit.Pixel
 
             anzahlMusterbuttons = ((R.Width \ 2) - 80 - 30) \ 70
@@ -232,9 +234,9 @@ Partial Public Class FormMain
                         prg.createVisitenkarte()
                     Catch ex As Exception
                         MessageBox.Show(ex.Message)
-                        ' If the preview can't be loaded, the slot is removed again, and the loop
-                        ' goes on with the next number.
-                        ReDim Preserve prg.Muster(nummer - 1)
+                        ' If the preview can't be loaded, the slot gets a blank image, so no empty
+                        ' slot is left for later numbers, and the loop goes on with the next number.
+                        prg.Muster(nummer) = New Bitmap(50, 50)
                     End Try
                 End If
             Next

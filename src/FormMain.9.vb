@@ -16,8 +16,9 @@ Partial Public Class FormMain
         ' Cancelling the dialog leaves all settings untouched.
         If d.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
+            Dim inputStream As FileStream = Nothing
             Try
-                Dim inputStream As FileStream = New FileStream(d.FileName, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+                inputStream = New FileStream(d.FileName, System.IO.FileMode.Open, System.IO.FileAccess.Read)
                 Dim r As BinaryReader = New BinaryReader(inputStream)
 
                 Dim Fontjetzt As String
@@ -440,7 +441,8 @@ Partial Public Class FormMain
             Catch ex As Exception
                 ' Any failure (a short or foreign file, an invalid font, a bad image) only shows
                 ' the message. Settings assigned before the failure keep their new values and are
-                ' not rolled back.
+                ' not rolled back. The file is closed.
+                If inputStream IsNot Nothing Then inputStream.Close()
                 MessageBox.Show(ex.Message)
             End Try
             Dim dat As String = My.Settings.Brieftext

@@ -55,7 +55,12 @@ Partial Public Class Programm
         liste.Add(leer)
         Dim i As Integer = 1
         Do While File.Exists(PfadMuster & "SF_MusterKlein" & i.ToString("0000") & ".jpg")
-            liste.Add(New Bitmap(PfadMuster & "SF_MusterKlein" & i.ToString("0000") & ".jpg"))
+            Try
+                liste.Add(New Bitmap(PfadMuster & "SF_MusterKlein" & i.ToString("0000") & ".jpg"))
+            Catch
+                ' Ein unlesbares Vorschaubild bekommt wie beim Download ein leeres Bild
+                liste.Add(New Bitmap(50, 50))
+            End Try
             i += 1
         Loop
         Muster = liste.ToArray()
@@ -396,7 +401,17 @@ Partial Public Class Programm
         Catch
             Return False
         End Try
-        Return Val(My.Settings.UpdateVorhanden) > Val(My.Settings.Programmversion)
+        Return Neuer(My.Settings.UpdateVorhanden, My.Settings.Programmversion)
+    End Function
+
+    ''' <summary>
+    ''' True, wenn Version a neuer als b ist, Teil für Teil: "1.10" ist neuer als "1.9". Was keine
+    ''' Version wie "1.9" ist, wird als Zahl verglichen.
+    ''' </summary>
+    Public Function Neuer(ByVal a As String, ByVal b As String) As Boolean
+        Dim x As Version = Nothing, y As Version = Nothing
+        If Version.TryParse(a, x) And Version.TryParse(b, y) Then Return x > y
+        Return Val(a) > Val(b)
     End Function
 
     Private Function Abfrage(ByVal url As String) As String

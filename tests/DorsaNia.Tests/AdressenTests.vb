@@ -194,11 +194,28 @@ Public Class AdressenTests
                              End Sub)
         Oberfläche.Antwort = Function(f) Oberfläche.DateiDialog(f, datei)
         Oberfläche.Ausführen(Sub() h.AdressenSpeichernToolStripMenuItem.PerformClick())
+        ' Eine Datei ohne Element für das leere Postfach
+        IO.File.WriteAllText(datei, Text.RegularExpressions.Regex.Replace(IO.File.ReadAllText(datei), "<Postfach\s*/>", ""))
         Oberfläche.Ausführen(Sub() h.DataSetAdressen.Tables("Adressen").Rows.Clear())
         Oberfläche.Ausführen(Sub() h.AdressenLadenToolStripMenuItem.PerformClick())
         Oberfläche.Antwort = Nothing
         Assert.Equal(datei, S.Default.DateiAdressen)
         Assert.Equal("Ost OHG", h.DataSetAdressen.Tables("Adressen").Rows(0)("Firma"))
+        ' Alle drei Wege, eine Adresse zu verwenden, nehmen das fehlende Postfach als leer
+        Oberfläche.Ausführen(Sub()
+                                 h.DataGridView1.ClearSelection()
+                                 h.DataGridView1.Rows(0).Selected = True
+                                 h.TextBoxAbsPostfach.Text = "Fach 1"
+                                 h.ButtonAdresseVerwenden.PerformClick()
+                                 Assert.Equal("", h.TextBoxAbsPostfach.Text)
+                                 h.TextBoxAbsPostfach.Text = "Fach 1"
+                                 Oberfläche.Auslösen(h.DataGridView1, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0))
+                                 Assert.Equal("", h.TextBoxAbsPostfach.Text)
+                                 h.TextBoxAbsPostfach.Text = "Fach 1"
+                             End Sub)
+        ImRasterBearbeiten(h.BearbeitenToolStripMenuItem, Sub(g) Oberfläche.Auslösen(g, "OnCellDoubleClick", New DataGridViewCellEventArgs(2, 0)))
+        Assert.Equal("", S.Default.AdrPostfach)
+        Assert.Equal("Köln", S.Default.AdrOrt)
     End Sub
 
     <Fact>

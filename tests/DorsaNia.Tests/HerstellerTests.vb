@@ -171,6 +171,15 @@ Public Class HerstellerTests
                                  Assert.Equal("Beständig AG", neu.DataSetAdressen.Tables("Adressen").Rows(0)("Firma"))
                                  Assert.Equal("Dauerartikel", neu.DataSetArtikel.Tables("Artikel").Rows(0)("Name"))
                              End Sub)
+
+        ' Eine beschädigte Adressdatei bleibt beim Beenden, wie sie ist
+        Oberfläche.Beenden()
+        Dim datei As String = S.Default.DateiAdressen
+        IO.File.WriteAllText(datei, "<DataSetAdressen><Adressen><Firma>Beständig")
+        Oberfläche.Starten()
+        Oberfläche.Beenden()
+        Assert.Equal("<DataSetAdressen><Adressen><Firma>Beständig", IO.File.ReadAllText(datei))
+        IO.File.Delete(datei)
     End Sub
 
 End Class

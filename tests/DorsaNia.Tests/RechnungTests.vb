@@ -38,6 +38,10 @@ Public Class RechnungTests
                                  Assert.Equal(Today.ToShortDateString, h.TextBoxDatumRechnung.Text)
                                  Oberfläche.Klick(h.LinkLabelErhöhen)
                                  Assert.Equal("RE-0101", h.TextBoxRechnungsnummer.Text)
+                                 ' Mehr als zehn Ziffern, etwa nach dem Datum
+                                 h.TextBoxRechnungsnummer.Text = "RE-20261215001"
+                                 Oberfläche.Klick(h.LinkLabelNeueRechnung)
+                                 Assert.Equal("RE-20261215002", h.TextBoxRechnungsnummer.Text)
                                  h.TextBoxDatumLieferung.Text = ""
                                  Oberfläche.Auslösen(h.TextBoxDatumLieferung, "OnDoubleClick", EventArgs.Empty)
                                  Assert.Equal(Today.ToShortDateString, S.Default.ReLieferdatum)
@@ -53,6 +57,8 @@ Public Class RechnungTests
     <Fact>
     Public Sub Rechnungsdatei_lädt_dieselben_Werte_und_Bilder()
         Dim datei = Oberfläche.Temp("test.FixRech")
+        ' Eine ältere, längere Datei, die überschrieben wird
+        IO.File.WriteAllBytes(datei, New Byte(199999) {})
         Oberfläche.Ausführen(Sub()
                                  h.TextBoxAbsFirma.Text = "Kunde AG"
                                  h.TextBoxAbsName.Text = "Schmidt"
@@ -65,9 +71,18 @@ Public Class RechnungTests
                                  Graphics.FromImage(b).Clear(Color.Blue)
                                  prg.Bild = b
                              End Sub)
-        Oberfläche.Antwort = Function(f) Oberfläche.DateiDialog(f, datei)
+        Dim gewählt As Boolean = False
+        Oberfläche.Antwort = Function(f)
+                                 ' Monos Frage, ob die Datei überschrieben wird: OK
+                                 If gewählt Then Oberfläche.Knöpfe(f).FirstOrDefault(Function(k) k.Text = "OK")?.PerformClick() : Return True
+                                 ' Speichern erst nach diesem Timer-Tick, damit der Timer die Frage beantworten kann
+                                 gewählt = Oberfläche.Knöpfe(f).Any(Function(k) k.Text = "Save")
+                                 If gewählt Then f.BeginInvoke(New Action(Sub() Oberfläche.DateiDialog(f, datei)))
+                                 Return gewählt
+                             End Function
         Oberfläche.Ausführen(Sub() h.ButtonSpeichernBrief.PerformClick())
-        Assert.True(IO.File.Exists(datei))
+        Assert.InRange(New IO.FileInfo(datei).Length, 1, 199999)
+        Oberfläche.Antwort = Function(f) Oberfläche.DateiDialog(f, datei)
         Oberfläche.Ausführen(Sub()
                                  Oberfläche.Klick(h.LinkLabelNeueRechnung)
                                  Oberfläche.Klick(h.LinkLabelArtikelLöschen)
