@@ -45,6 +45,7 @@ Public Class Oberfläche
         End If
         bereit.Reset()
         Haupt = Nothing
+        ruhig = 0
         thread = New Thread(Sub()
                                 Dim t As New System.Windows.Forms.Timer With {.Interval = 150}
                                 AddHandler t.Tick, AddressOf Beantworten
@@ -66,17 +67,20 @@ Public Class Oberfläche
     End Sub
 
     Private Shared Sub Beantworten(sender As Object, e As EventArgs)
+        Dim dialog As Boolean = False
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If TypeOf f Is FormMain Then
                 Haupt = DirectCast(f, FormMain)
             ElseIf f.Visible And f.Name <> "PrintingDialog" Then
+                dialog = True
                 If Antwort IsNot Nothing AndAlso Antwort(f) Then Continue For
                 Dim knopf = Knöpfe(f).FirstOrDefault(Function(b) {"No", "Nein", "Schließen", "Abbrechen", "Cancel", "OK", "Ok", "Close"}.Contains(b.Text.Replace("&", "")))
                 If knopf IsNot Nothing Then knopf.PerformClick() Else f.Close()
             End If
         Next
-        ' Bereit, wenn das Hauptfenster drei Ticks lang allein offen ist (Load zeigt nacheinander mehrere Dialoge)
-        ruhig = If(Haupt IsNot Nothing AndAlso Haupt.Visible AndAlso Haupt.Enabled AndAlso Application.OpenForms.Cast(Of Form).Count(Function(x) x.Visible) = 1, ruhig + 1, 0)
+        ' Bereit, wenn das Hauptfenster drei Ticks lang allein offen ist (Load zeigt nacheinander mehrere Dialoge;
+        ' ein Tick, der einen Dialog beantwortet, zählt nicht)
+        ruhig = If(Not dialog AndAlso Haupt IsNot Nothing AndAlso Haupt.Visible AndAlso Haupt.Enabled AndAlso Application.OpenForms.Cast(Of Form).Count(Function(x) x.Visible) = 1, ruhig + 1, 0)
         If ruhig >= 3 Then bereit.Set()
     End Sub
 
