@@ -11,7 +11,6 @@ Partial Public Class FormMain
 
 
         Dim tSaveFile As New SaveFileDialog
-        Dim FileStr As String
         tSaveFile.Filter = "Designdatei *.sfdesign|*.sfdesign"
         If IO.Directory.Exists(My.Settings.Verzeichnis) Then
             tSaveFile.InitialDirectory = My.Settings.Verzeichnis
@@ -178,11 +177,10 @@ Partial Public Class FormMain
                 BW_OBJ.Write(My.Settings.SeiteRandText)
                 BW_OBJ.Write(My.Settings.BildPositionLeft)
                 BW_OBJ.Write(My.Settings.BildPositionTop)
-                ' nix is never assigned, so this writes 29 Single zeros (116 bytes). These keep
-                ' the slots between BildPositionTop and the style flags at a fixed size.
-                Dim nix As Single
+                ' 29 Single zeros (116 bytes) keep the slots between BildPositionTop and the style
+                ' flags at a fixed size.
                 For i As Integer = 1 To 29
-                    BW_OBJ.Write(nix)
+                    BW_OBJ.Write(0.0F)
                 Next
                 BW_OBJ.Write(My.Settings.FontAbsender.Bold)
                 BW_OBJ.Write(My.Settings.FontAbsender.Italic)
@@ -207,11 +205,9 @@ Partial Public Class FormMain
                 BW_OBJ.Write(My.Settings.LinieAbsender)
                 BW_OBJ.Write(My.Settings.BildPositionManuell)
 
-                ' nixbool stays False, so this writes 28 zero bytes. This keeps FontArtikel and
-                ' the later fields at a fixed offset.
-                Dim nixbool As Boolean
+                ' 28 zero bytes (False) keep FontArtikel and the later fields at a fixed offset.
                 For i As Integer = 1 To 28
-                    BW_OBJ.Write(nixbool)
+                    BW_OBJ.Write(False)
                 Next
 
                 BW_OBJ.Write(My.Settings.FontArtikel.Name)
@@ -262,8 +258,7 @@ Partial Public Class FormMain
                     BW_OBJ.Write(arr.Length) ' hier die zu lesende Buffergröße
                     BW_OBJ.Write(arr)
                 Else
-                    Dim I As Integer = 0
-                    BW_OBJ.Write(I)
+                    BW_OBJ.Write(0)
                 End If
 
                 Dim arrM As Byte() = Nothing
@@ -276,8 +271,7 @@ Partial Public Class FormMain
                     BW_OBJ.Write(arrM.Length) ' hier die zu lesende Buffergröße
                     BW_OBJ.Write(arrM)
                 Else
-                    Dim I As Integer = 0
-                    BW_OBJ.Write(I)
+                    BW_OBJ.Write(0)
                 End If
 
                 Dim arrH As Byte() = Nothing
@@ -290,8 +284,7 @@ Partial Public Class FormMain
                     BW_OBJ.Write(arrH.Length) ' hier die zu lesende Buffergröße
                     BW_OBJ.Write(arrH)
                 Else
-                    Dim I As Integer = 0
-                    BW_OBJ.Write(I)
+                    BW_OBJ.Write(0)
                 End If
 
                 ' This is reached only when every write succeeded. Closing the stream writes out

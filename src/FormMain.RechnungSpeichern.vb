@@ -1,4 +1,4 @@
-Imports System.IO, System.Drawing.Drawing2D
+Imports System.IO
 
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
@@ -37,11 +37,6 @@ Partial Public Class FormMain
                 dlg.FileName = My.Settings.ReNummer & "  " & Today.Year & "-" & Today.Month & "-" & Today.Day & " " & My.Settings.AdrName
             End If
         End If
-
-        ' _bf and _ds are never assigned, so they are always False and 0. They only give the
-        ' filler below its type: one byte per Boolean, four bytes per Single.
-        Dim _bf As Boolean
-        Dim _ds As Single
 
         If dlg.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             ' The folder is remembered as soon as the dialog is confirmed, before writing. It is
@@ -294,12 +289,13 @@ Partial Public Class FormMain
 
                 Dim z As Integer
                 ' 22 Singles of 0 and then 50 Booleans of False: 88 plus 50 bytes of filler. These
-                ' fixed counts keep the following fields in place.
+                ' fixed counts keep the following fields in place. The literals fix the type: one
+                ' byte per Boolean, four bytes per Single.
                 For z = 1 To 22
-                    _writer.Write(_ds)
+                    _writer.Write(0.0F)
                 Next
                 For z = 1 To 50
-                    _writer.Write(_bf)
+                    _writer.Write(False)
                 Next
                 ' The units per line item, ME1 to ME24, noted near Einheit above, are placed here
                 ' in the file.
@@ -420,8 +416,7 @@ Partial Public Class FormMain
                     _writer.Write(_bildformat.Length)
                     _writer.Write(_bildformat)
                 Else 'oder halt die Länge 0 dann beim LADEN merken -> kein byte() vorhanden
-                    Dim _info As Integer = 0
-                    _writer.Write(_info)
+                    _writer.Write(0)
                 End If
 
                 'es würde auch reichen den namen des Bildes zu speichern - UND bild beim AUFMACHEN laden
@@ -440,8 +435,7 @@ Partial Public Class FormMain
                     _writer.Write(_bildformatMuster.Length)
                     _writer.Write(_bildformatMuster)
                 Else
-                    Dim _info As Integer = 0
-                    _writer.Write(_info)
+                    _writer.Write(0)
                 End If
 
                 Dim _bildformatHintergrund() As Byte = Nothing
@@ -456,8 +450,7 @@ Partial Public Class FormMain
                     _writer.Write(_bildformatHintergrund.Length)
                     _writer.Write(_bildformatHintergrund)
                 Else
-                    Dim _info As Integer = 0
-                    _writer.Write(_info)
+                    _writer.Write(0)
                 End If
 
                 ' Closing the FileStream writes out its buffered bytes. The BinaryWriter adds no
