@@ -1,7 +1,6 @@
 Option Strict Off
 
 Imports System.IO
-Imports System.Drawing
 
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
@@ -24,19 +23,18 @@ Partial Public Class FormMain
                 Dim Fontjetzt As String
                 Dim FontGröße As Single
                 Dim bit1, bit2, bit3, bit4 As Boolean
-                Dim ii As Integer
+                Dim argb As Integer
                 Dim fs As FontStyle
-                Dim s As String
 
                 ' The file is read strictly in the order it was written. These six strings are
                 ' skipped but must still be read, because dropping or reordering any read shifts
                 ' every later field.
-                s = r.ReadString
-                s = r.ReadString
-                s = r.ReadString
-                s = r.ReadString
-                s = r.ReadString
-                s = r.ReadString
+                r.ReadString()
+                r.ReadString()
+                r.ReadString()
+                r.ReadString()
+                r.ReadString()
+                r.ReadString()
 
                 My.Settings.Bankleitzahl = r.ReadString
                 My.Settings.Bankverbindung = r.ReadString
@@ -60,10 +58,10 @@ Partial Public Class FormMain
                 If bit3 = True Then fs += FontStyle.Underline
                 My.Settings.Brieffont = New Font(Fontjetzt, FontGröße, fs)
                 ' Colours in this part of the file are stored as Int32 ARGB values.
-                ii = r.ReadInt32
-                My.Settings.BrieffontFarbe = Color.FromArgb(ii)
-                s = r.ReadString
-                s = r.ReadString
+                argb = r.ReadInt32
+                My.Settings.BrieffontFarbe = Color.FromArgb(argb)
+                r.ReadString()
+                r.ReadString()
                 My.Settings.DruckAusgleichX = r.ReadSingle
                 My.Settings.DruckAusgleichY = r.ReadSingle
                 My.Settings.Fax = r.ReadString
@@ -123,15 +121,15 @@ Partial Public Class FormMain
 
                 My.Settings.FontKlein = New Font(Fontjetzt, FontGröße, fs)
 
-                ii = r.ReadInt32
-                My.Settings.FontAdresseFarbe = Color.FromArgb(ii)
+                argb = r.ReadInt32
+                My.Settings.FontAdresseFarbe = Color.FromArgb(argb)
 
-                ii = r.ReadInt32
+                argb = r.ReadInt32
 
-                My.Settings.FontAdresseKleinFarbe = Color.FromArgb(ii)
+                My.Settings.FontAdresseKleinFarbe = Color.FromArgb(argb)
 
-                ii = r.ReadInt32
-                My.Settings.Hintergrundfarbe = Color.FromArgb(ii)
+                argb = r.ReadInt32
+                My.Settings.Hintergrundfarbe = Color.FromArgb(argb)
 
                 My.Settings.Höhe = r.ReadSingle
 
@@ -169,18 +167,18 @@ Partial Public Class FormMain
                 My.Settings.Telefon = r.ReadString
                 My.Settings.Textausrichtung = r.ReadInt32
                 My.Settings.TextausrichtungUnten = r.ReadInt32
-                ii = r.ReadInt32
-                My.Settings.FontFarbe = Color.FromArgb(ii)
-                ii = r.ReadInt32
-                My.Settings.Textfarbe2 = Color.FromArgb(ii)
+                argb = r.ReadInt32
+                My.Settings.FontFarbe = Color.FromArgb(argb)
+                argb = r.ReadInt32
+                My.Settings.Textfarbe2 = Color.FromArgb(argb)
 
                 My.Settings.UId = r.ReadString
                 My.Settings.Zusatz = r.ReadString
                 My.Settings.HintergrundFile = r.ReadString
 
-                ' Each of these fonts is stored in three places: the name here, the size at
-                ' 210-214 and the style flags at 228-279. The fonts can only be built once all
-                ' three have been read.
+                ' Each of these fonts is stored in three places: the name here, the size beside its
+                ' colour after HintergrundFarbüberlauf, and the style flags after the 29 skipped
+                ' floats. The fonts can only be built once all three have been read.
                 Dim _FontAbsender As String = r.ReadString
                 Dim _FontAbsenderGröße As Single
                 Dim _FontAbsenderKlein As String = r.ReadString
@@ -194,22 +192,21 @@ Partial Public Class FormMain
 
                 My.Settings.MusterFile = r.ReadString
 
-                s = r.ReadString
-                s = r.ReadString
-                s = r.ReadString
-                s = r.ReadString
-                s = r.ReadString
-                s = r.ReadString
+                r.ReadString()
+                r.ReadString()
+                r.ReadString()
+                r.ReadString()
+                r.ReadString()
+                r.ReadString()
 
-                Dim _FontMusterText As String = r.ReadString
-
-                Dim checkSum As Boolean
+                ' The program version the design was written with; older files hold "Res" here.
+                Dim _Dateiversion As String = r.ReadString
 
                 Dim j As Integer
 
                 ' Thirty-six stored strings are read and discarded only to keep the position.
                 For j = 1 To 36
-                    s = r.ReadString
+                    r.ReadString()
                 Next j
                 My.Settings.MusterFarbverschiebung = r.ReadSingle
                 My.Settings.HintergrundArt = r.ReadSingle
@@ -234,7 +231,7 @@ Partial Public Class FormMain
 
                 ' Twenty-nine stored floats are read and discarded only to keep the position.
                 For j = 1 To 29
-                    s = r.ReadSingle
+                    r.ReadSingle()
                 Next j
 
                 Dim bit5, bit6, bit7, bit8 As Boolean
@@ -292,10 +289,9 @@ Partial Public Class FormMain
                 My.Settings.LinieAbsender = r.ReadBoolean
                 My.Settings.BildPositionManuell = r.ReadBoolean
 
-                checkSum = False
                 ' Twenty-eight stored flags are read and discarded only to keep the position.
                 For j = 1 To 28
-                    checkSum = r.ReadBoolean
+                    r.ReadBoolean()
                 Next j
 
                 'Neue, tatsächlich verwendete Eigenschaften:
@@ -335,8 +331,8 @@ Partial Public Class FormMain
                 If bit2 = True Then fs += FontStyle.Italic
                 If bit4 = True Then fs += FontStyle.Strikeout
                 If bit3 = True Then fs += FontStyle.Underline
-                ' This replaces the FontDatum built at 259, so the block at 251-259 only advances
-                ' the reader.
+                ' This replaces the FontDatum built from the style flags above, so that block only
+                ' advances the reader.
                 My.Settings.FontDatum = New Font(Fontjetzt, FontGröße, fs)
 
                 fs = FontStyle.Regular
@@ -351,66 +347,66 @@ Partial Public Class FormMain
                 If bit3 = True Then fs += FontStyle.Underline
                 My.Settings.FontRechnung = New Font(Fontjetzt, FontGröße, fs)
 
-                ' This replaces the FontFarbe value read at 168, so the earlier one only advances
-                ' the reader.
-                ii = r.ReadInt32
-                My.Settings.FontFarbe = Color.FromArgb(ii)
-                ii = r.ReadInt32
-                My.Settings.FontFarbeArtikel = Color.FromArgb(ii)
-                ii = r.ReadInt32
-                My.Settings.FontFarbeArtikelüberschrift = Color.FromArgb(ii)
-                ii = r.ReadInt32
-                My.Settings.FontFarbeRechnung = Color.FromArgb(ii)
+                ' This replaces the FontFarbe value read after TextausrichtungUnten, so the earlier
+                ' one only advances the reader.
+                argb = r.ReadInt32
+                My.Settings.FontFarbe = Color.FromArgb(argb)
+                argb = r.ReadInt32
+                My.Settings.FontFarbeArtikel = Color.FromArgb(argb)
+                argb = r.ReadInt32
+                My.Settings.FontFarbeArtikelüberschrift = Color.FromArgb(argb)
+                argb = r.ReadInt32
+                My.Settings.FontFarbeRechnung = Color.FromArgb(argb)
 
-                Dim bi() As Byte
+                Dim bildDaten() As Byte
 
-                Dim bb As Integer
+                Dim länge As Integer
 
                 ' Each embedded image is an Int32 byte count followed by the bytes. A count of
                 ' zero or less means no image.
-                bb = r.ReadInt32
+                länge = r.ReadInt32
 
                 ' The image is cleared first so an image from a previously loaded design does not
                 ' survive when this file has none.
                 prg.Bild = Nothing
 
-                If bb > 0 Then
+                If länge > 0 Then
                     'Die Image-Datei
-                    bi = r.ReadBytes(bb)
+                    bildDaten = r.ReadBytes(länge)
 
                     ' ReadBytes returns fewer bytes at the end of the file, and an empty array is
                     ' skipped.
-                    If bi.Length > 0 Then
+                    If bildDaten.Length > 0 Then
                         ' The MemoryStream stays open because GDI+ needs the source stream for as
                         ' long as the Image is used.
-                        Dim ms As New MemoryStream(bi)
+                        Dim ms As New MemoryStream(bildDaten)
                         prg.Bild = Image.FromStream(ms)
                     End If
                 End If
 
                 'Das Muster
 
-                bb = r.ReadInt32
+                länge = r.ReadInt32
 
                 prg.BildMuster = Nothing
 
-                If bb > 0 Then
-                    bi = r.ReadBytes(bb)
-                    If bi.Length > 0 Then
-                        Dim ms As New MemoryStream(bi)
+                If länge > 0 Then
+                    bildDaten = r.ReadBytes(länge)
+                    If bildDaten.Length > 0 Then
+                        Dim ms As New MemoryStream(bildDaten)
                         prg.BildMuster = Image.FromStream(ms)
                     End If
                 End If
 
                 'Den Hintergrund
-                bb = r.ReadInt32
+                länge = r.ReadInt32
 
                 prg.BildHintergrund = Nothing
 
-                If bb > 0 Then
-                    bi = r.ReadBytes(bb)
-                    If bi.Length > 0 Then
-                        Dim ms As New MemoryStream(bi)
+                If länge > 0 Then
+                    bildDaten = r.ReadBytes(länge)
+                    If bildDaten.Length > 0 Then
+                        Dim ms As New MemoryStream(bildDaten)
                         prg.BildHintergrund = Image.FromStream(ms)
                     End If
                 End If
@@ -418,9 +414,9 @@ Partial Public Class FormMain
                 ' All embedded data has been read before the stream is closed.
                 inputStream.Close()
 
-                ' With the marker "Res", the image is taken from the file at Bildpfad instead, but
+                ' With the version marker "Res", the image is taken from the file at Bildpfad instead, but
                 ' only if that file exists. Otherwise the embedded image read above is kept.
-                If _FontMusterText = "Res" Then
+                If _Dateiversion = "Res" Then
                     If My.Settings.Bildpfad <> "" Then
                         If File.Exists(My.Settings.Bildpfad) Then
                             prg.Bild = Image.FromFile(My.Settings.Bildpfad)
@@ -445,7 +441,6 @@ Partial Public Class FormMain
                 If inputStream IsNot Nothing Then inputStream.Close()
                 MessageBox.Show(ex.Message)
             End Try
-            Dim dat As String = My.Settings.Brieftext
 
             ' The previews and business card are redrawn even after a failed load, so they show
             ' whatever mix of settings was reached.

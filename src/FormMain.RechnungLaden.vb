@@ -122,7 +122,7 @@ Partial Public Class FormMain
                 ' Font record layout used throughout: name (String), size (Single), then bold,
                 ' italic, underline, strikeout (Boolean each).
                 Dim strName As String = binReader.ReadString
-                Dim strSize As Single = binReader.ReadSingle
+                Dim FontGröße As Single = binReader.ReadSingle
 
                 Dim bold As Boolean = binReader.ReadBoolean
                 Dim kursiv As Boolean = binReader.ReadBoolean
@@ -141,7 +141,7 @@ Partial Public Class FormMain
 
                 ' The Font constructor throws for a size of 0 or less. The Catch below then stops
                 ' the rest of the load.
-                My.Settings.Brieffont = New Font(strName, strSize, Style)
+                My.Settings.Brieffont = New Font(strName, FontGröße, Style)
 
                 ' The colour is stored as a 32-bit ARGB value with alpha in the top byte.
                 Farbe = binReader.ReadInt32()
@@ -156,7 +156,7 @@ Partial Public Class FormMain
                 My.Settings.Firma = binReader.ReadString
 
                 strName = binReader.ReadString
-                strSize = binReader.ReadSingle
+                FontGröße = binReader.ReadSingle
 
                 bold = binReader.ReadBoolean
                 kursiv = binReader.ReadBoolean
@@ -173,13 +173,13 @@ Partial Public Class FormMain
                 If durchgestrichen Then Style += FontStyle.Strikeout
                 If unterstrichen Then Style += FontStyle.Underline
 
-                My.Settings.Font = New Font(strName, strSize, Style)
+                My.Settings.Font = New Font(strName, FontGröße, Style)
 
                 Style = FontStyle.Regular
 
                 Style = FontStyle.Regular
                 strName = binReader.ReadString
-                strSize = binReader.ReadSingle
+                FontGröße = binReader.ReadSingle
 
                 bold = binReader.ReadBoolean
                 kursiv = binReader.ReadBoolean
@@ -191,12 +191,12 @@ Partial Public Class FormMain
                 If durchgestrichen Then Style += FontStyle.Strikeout
                 If unterstrichen Then Style += FontStyle.Underline
 
-                My.Settings.FontAdresse = New Font(strName, strSize, Style)
+                My.Settings.FontAdresse = New Font(strName, FontGröße, Style)
 
                 Style = FontStyle.Regular
 
                 strName = binReader.ReadString
-                strSize = binReader.ReadSingle
+                FontGröße = binReader.ReadSingle
 
                 bold = binReader.ReadBoolean
                 kursiv = binReader.ReadBoolean
@@ -208,12 +208,12 @@ Partial Public Class FormMain
                 If durchgestrichen Then Style += FontStyle.Strikeout
                 If unterstrichen Then Style += FontStyle.Underline
 
-                My.Settings.FontAdresseKlein = New Font(strName, strSize, Style)
+                My.Settings.FontAdresseKlein = New Font(strName, FontGröße, Style)
 
                 Style = FontStyle.Regular
 
                 strName = binReader.ReadString
-                strSize = binReader.ReadSingle
+                FontGröße = binReader.ReadSingle
 
                 bold = binReader.ReadBoolean
                 kursiv = binReader.ReadBoolean
@@ -228,7 +228,7 @@ Partial Public Class FormMain
 
                 ' Two Int32 colours follow this font record: first the address colour, then the
                 ' small address colour.
-                My.Settings.FontKlein = New Font(strName, strSize, Style)
+                My.Settings.FontKlein = New Font(strName, FontGröße, Style)
 
                 Farbe = binReader.ReadInt32()
                 My.Settings.FontAdresseFarbe = Color.FromArgb(Farbe)
@@ -238,7 +238,7 @@ Partial Public Class FormMain
                 Style = FontStyle.Regular
 
                 strName = binReader.ReadString
-                strSize = binReader.ReadSingle
+                FontGröße = binReader.ReadSingle
 
                 bold = binReader.ReadBoolean
                 kursiv = binReader.ReadBoolean
@@ -250,12 +250,12 @@ Partial Public Class FormMain
                 If durchgestrichen Then Style += FontStyle.Strikeout
                 If unterstrichen Then Style += FontStyle.Underline
 
-                My.Settings.FontArtikel = New Font(strName, strSize, Style)
+                My.Settings.FontArtikel = New Font(strName, FontGröße, Style)
 
                 Style = FontStyle.Regular
 
                 strName = binReader.ReadString
-                strSize = binReader.ReadSingle
+                FontGröße = binReader.ReadSingle
 
                 bold = binReader.ReadBoolean
                 kursiv = binReader.ReadBoolean
@@ -267,12 +267,12 @@ Partial Public Class FormMain
                 If durchgestrichen Then Style += FontStyle.Strikeout
                 If unterstrichen Then Style += FontStyle.Underline
 
-                My.Settings.FontArtikelÜberschrift = New Font(strName, strSize, Style)
+                My.Settings.FontArtikelÜberschrift = New Font(strName, FontGröße, Style)
 
                 Style = FontStyle.Regular
 
                 strName = binReader.ReadString
-                strSize = binReader.ReadSingle
+                FontGröße = binReader.ReadSingle
 
                 bold = binReader.ReadBoolean
                 kursiv = binReader.ReadBoolean
@@ -284,12 +284,12 @@ Partial Public Class FormMain
                 If durchgestrichen Then Style += FontStyle.Strikeout
                 If unterstrichen Then Style += FontStyle.Underline
 
-                My.Settings.FontDatum = New Font(strName, strSize, Style)
+                My.Settings.FontDatum = New Font(strName, FontGröße, Style)
 
                 Style = FontStyle.Regular
 
                 strName = binReader.ReadString
-                strSize = binReader.ReadSingle
+                FontGröße = binReader.ReadSingle
 
                 bold = binReader.ReadBoolean
                 kursiv = binReader.ReadBoolean
@@ -301,7 +301,7 @@ Partial Public Class FormMain
                 If durchgestrichen Then Style += FontStyle.Strikeout
                 If unterstrichen Then Style += FontStyle.Underline
 
-                My.Settings.FontRechnung = New Font(strName, strSize, Style)
+                My.Settings.FontRechnung = New Font(strName, FontGröße, Style)
 
                 Farbe = binReader.ReadInt32()
                 My.Settings.Hintergrundfarbe = Color.FromArgb(Farbe)
@@ -353,13 +353,14 @@ Partial Public Class FormMain
 
                 My.Settings.UId = binReader.ReadString
                 My.Settings.Zusatz = binReader.ReadString
-                ' Marker string that decides whether the extended block further down is present.
-                Dim hhh As String = binReader.ReadString
+                ' The program version the invoice was written with. It decides whether the extended
+                ' block further down is present: older files hold the marker "Res" here.
+                Dim dateiversion As String = binReader.ReadString
 
                 ' Reserved string slots. They carry no data but must still be read, or every later
                 ' field would be read from the wrong offset.
                 For i = 1 To 49
-                    Dim leer As String = binReader.ReadString
+                    binReader.ReadString()
                 Next
 
                 My.Settings.MwSt2 = binReader.ReadSingle
@@ -403,16 +404,16 @@ Partial Public Class FormMain
                 ' Reserved Single and Boolean slots, read and discarded only to keep the position
                 ' in step with the writer.
                 For i = 1 To 22
-                    Dim leer = binReader.ReadSingle()
+                    binReader.ReadSingle()
                 Next
                 For i = 1 To 50
-                    Dim leer = binReader.ReadBoolean()
+                    binReader.ReadBoolean()
                 Next
 
-                ' The block up to the matching End If is read only when the marker string from the
+                ' The block up to the matching End If is read only when the version string from the
                 ' header is not "Res". A file whose marker is "Res" ends after the reserved slots,
                 ' and every setting below keeps its current value.
-                If Not hhh = "Res" Then
+                If Not dateiversion = "Res" Then
 
 
                     My.Settings.ME1 = binReader.ReadString()
