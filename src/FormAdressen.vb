@@ -12,11 +12,11 @@ Public Class FormAdressen
     Private Sub DataGridView1_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
         ' A double-click on a column header reports RowIndex -1.
         If e.RowIndex < 0 Then Exit Sub
-        Dim lrvi As System.Data.DataRowView
-        lrvi = DirectCast(DataGridView1.Rows(e.RowIndex).DataBoundItem, System.Data.DataRowView)
-        If lrvi Is Nothing Then Exit Sub
+        Dim zeile As System.Data.DataRowView
+        zeile = DirectCast(DataGridView1.Rows(e.RowIndex).DataBoundItem, System.Data.DataRowView)
+        If zeile Is Nothing Then Exit Sub
         ' CInt requires a non-null Id in the selected row.
-        prg.SelectedAdresse = CInt(lrvi("Id"))
+        prg.SelectedAdresse = CInt(zeile("Id"))
 
         ' Cell indexes follow the designer column order: 0 Kundennummer, 1 Anrede, 2 Firma through
         ' 10 Ort, 21 Kategorie. Reordering the columns breaks this mapping. Convert.ToString gives ""
@@ -42,7 +42,6 @@ Public Class FormAdressen
     Private Sub dataGridView1_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView1.CellFormatting
 
 
-        Dim val As String = TryCast(e.Value, String)
         ' DBNull cells show the column's null text, and FormattingApplied stops any further
         ' formatting of the value.
         If IsDBNull(e.Value) Then

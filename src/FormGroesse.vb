@@ -30,7 +30,7 @@ Public Class FormGröße
         prg.createVisitenkarte()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles ButtonÜbernehmen.Click
+    Private Sub ButtonÜbernehmen_Click(sender As Object, e As EventArgs) Handles ButtonÜbernehmen.Click
         My.Settings.Musterrand = CSng(NumericUpDownRand.Value)
         My.Settings.SeiteRandLinks = CSng(NumericUpDownRandLinks.Value)
         My.Settings.SeiteRandRechts = CSng(NumericUpDownRandRechts.Value)

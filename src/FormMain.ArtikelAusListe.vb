@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
 

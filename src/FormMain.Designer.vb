@@ -1,5 +1,3 @@
-Imports System.ComponentModel
-
 Partial Class FormMain
     Inherits System.Windows.Forms.Form
 

@@ -1,9 +1,5 @@
-Imports System.Net.Mail
-Imports System.IO
 Partial Public Class FormMain
    Inherits System.Windows.Forms.Form
-
-   'Wird vom Windows Form-Designer benötigt.
 
    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
       ArtikelFüllen()
@@ -18,8 +14,8 @@ Partial Public Class FormMain
    Private Sub DataGridView1_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataGridView1.MouseDoubleClick
 
       If DataGridView1.SelectedRows.Count > 0 Then
-         Dim Rows = CType(DataGridView1.SelectedRows(0).DataBoundItem, DataRowView)
-         prg.SelectedAdresse = CInt(Rows("Id"))
+         Dim row = CType(DataGridView1.SelectedRows(0).DataBoundItem, DataRowView)
+         prg.SelectedAdresse = CInt(row("Id"))
 
          ' Convert.ToString: eine leere Zelle (DBNull) gibt ""
          TextBoxAbsFirma.Text = Convert.ToString(DataGridView1.SelectedRows(0).Cells(0).Value)

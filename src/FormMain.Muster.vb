@@ -208,7 +208,6 @@ Partial Public Class FormMain
         'Zwei Downloads: SF_MusterKlein (für den Vorschaubutton) und SF_Muster für Entstehung
         Dim Pfad1 As String = "", Pfad2 As String = ""
         Try
-            Dim name = prg.PfadMuster & "SF_MusterKlein"
             For nummer = 1 To My.Settings.MusterMax
                 ' Numbers are padded to four digits, e.g. 7 becomes "0007".
                 Pfad1 = prg.PfadMuster & "SF_MusterKlein" & nummer.ToString("0000") & ".jpg"

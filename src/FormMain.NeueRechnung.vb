@@ -102,7 +102,6 @@ Partial Public Class FormMain
         Dim strBildKlein As String = ""
         Dim strBild As String = ""
         Try
-            Dim myString As String = prg.PfadMuster & "SF_MusterKlein"
             For i = 1 To My.Settings.MusterMax
                 ' Files are numbered with four digits, so i = 7 gives "SF_MusterKlein0007.jpg" and
                 ' "SF_Muster0007.jpg".
@@ -612,7 +611,7 @@ Partial Public Class FormMain
         End If
     End Sub
 
-    Private Sub TextBoxArtikel190_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxArtikel19.LostFocus
+    Private Sub TextBoxArtikel19_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxArtikel19.LostFocus
         If Not My.Settings.AutoText.Contains(TextBoxArtikel19.Text) Then
             My.Settings.AutoText.Add(TextBoxArtikel19.Text)
         End If

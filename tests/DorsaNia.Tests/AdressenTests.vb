@@ -1,7 +1,7 @@
 Imports S = DorsaNia.My.MySettings
 
 ''' <summary>
-''' Jobs 13 bis 15: Adressbuch, Artikelliste, gespeicherte Artikeltexte.
+''' Adressbuch, Artikelliste, gespeicherte Artikeltexte.
 ''' </summary>
 <Collection("Programm")>
 Public Class AdressenTests

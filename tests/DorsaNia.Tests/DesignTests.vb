@@ -1,7 +1,7 @@
 Imports S = DorsaNia.My.MySettings
 
 ''' <summary>
-''' Jobs 2 bis 9: Absender, Muster und Schnitt, Hintergrund, Logo, Schrift und Ausrichtung, Größe, Ansicht, Designdatei.
+''' Absender, Muster und Schnitt, Hintergrund, Logo, Schrift und Ausrichtung, Größe, Ansicht, Designdatei.
 ''' </summary>
 <Collection("Programm")>
 Public Class DesignTests

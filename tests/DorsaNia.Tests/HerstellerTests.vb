@@ -1,7 +1,7 @@
 Imports S = DorsaNia.My.MySettings
 
 ''' <summary>
-''' Jobs 16 bis 20: Musterdownload, Updateprüfung, Bestellen und Freischalten, Hilfe-Menü, Beenden.
+''' Musterdownload, Updateprüfung, Bestellen und Freischalten, Hilfe-Menü, Beenden.
 ''' Der Herstellerserver (stubs/) meldet Version 2.0.
 ''' </summary>
 <Collection("Programm")>

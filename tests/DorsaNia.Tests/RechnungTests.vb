@@ -2,7 +2,7 @@ Imports System.Drawing.Printing
 Imports S = DorsaNia.My.MySettings
 
 ''' <summary>
-''' Jobs 10 bis 12: Rechnungseingabe, Rechnungsdatei, Druck und Vorschau.
+''' Rechnungseingabe, Rechnungsdatei, Druck und Vorschau.
 ''' </summary>
 <Collection("Programm")>
 Public Class RechnungTests
