@@ -206,28 +206,28 @@ Partial Public Class FormMain
         Me.Cursor = Cursors.WaitCursor
         Dim nummer As Integer
         'Zwei Downloads: SF_MusterKlein (für den Vorschaubutton) und SF_Muster für Entstehung
-        Dim Pfad1 As String = "", Pfad2 As String = ""
+        Dim PfadKlein As String = "", PfadGroß As String = ""
         Try
             For nummer = 1 To My.Settings.MusterMax
                 ' Numbers are padded to four digits, e.g. 7 becomes "0007".
-                Pfad1 = prg.PfadMuster & "SF_MusterKlein" & nummer.ToString("0000") & ".jpg"
-                Pfad2 = prg.PfadMuster & "SF_Muster" & nummer.ToString("0000") & ".jpg"
+                PfadKlein = prg.PfadMuster & "SF_MusterKlein" & nummer.ToString("0000") & ".jpg"
+                PfadGroß = prg.PfadMuster & "SF_Muster" & nummer.ToString("0000") & ".jpg"
                 ' A pair counts as present once the small preview exists. The large file is
                 ' fetched first, so a present preview implies the large one was also written.
-                If Not File.Exists(Pfad1) Then
+                If Not File.Exists(PfadKlein) Then
                     ' The arguments request the progress UI, a 500 ms timeout and overwriting. On
                     ' cancel an exception is thrown, which leads to the outer Catch.
                     My.Computer.Network.DownloadFile _
                         ("http://www.downloads.example/download/Grafikpaket/Muster2/SF_Muster" & nummer.ToString("0000") & ".jpg", _
-                         Pfad2, "", "", True, 500, True, FileIO.UICancelOption.ThrowException)
+                         PfadGroß, "", "", True, 500, True, FileIO.UICancelOption.ThrowException)
                     My.Computer.Network.DownloadFile _
                         ("http://www.downloads.example/download/Grafikpaket/Muster2/SF_MusterKlein" & nummer.ToString("0000") & ".jpg", _
-                         Pfad1, "", "", True, 500, True, FileIO.UICancelOption.ThrowException)
+                         PfadKlein, "", "", True, 500, True, FileIO.UICancelOption.ThrowException)
                     Try
                         ' The array is grown to exactly nummer, so the new slot is the index of
                         ' the file just loaded.
                         ReDim Preserve prg.Muster(nummer)
-                        prg.Muster(nummer) = New Bitmap(Pfad1)
+                        prg.Muster(nummer) = New Bitmap(PfadKlein)
                         My.Settings.MusterBild = nummer
                         PanelMusterBild.Refresh()
                         prg.createVisitenkarte()
@@ -248,8 +248,8 @@ Partial Public Class FormMain
             Try
                 ' Only the current number's files are deleted. Earlier completed pairs stay, and
                 ' the link stays visible, so the next click resumes at the first missing preview.
-                If File.Exists(Pfad1) Then File.Delete(Pfad1)
-                If File.Exists(Pfad2) Then File.Delete(Pfad2)
+                If File.Exists(PfadKlein) Then File.Delete(PfadKlein)
+                If File.Exists(PfadGroß) Then File.Delete(PfadGroß)
             Catch
             End Try
         End Try
